@@ -55,7 +55,10 @@ Module utilitaires
         Return True
     End Function
     Public Function sendlog() As Boolean
-
+        Dim retmes As String = Nothing
+        If Not ftp_acces Then Return True
+        ' The log goes to the upload folder as <store>_<yyyyMMdd>.log.
+        Return sendFileFtp((ftpUpLoad + "\" + getvaleur("MAGASIN") + "_" + Format(Now, "yyyyMMdd") + ".log").Replace("\", unix), "log.txt", retmes)
     End Function
 
     ''' <summary>
@@ -266,8 +269,8 @@ Module utilitaires
         If format_produit = "" Then format_produit = "V1.0"
         If unix = "" Then unix = "/"
         If cab0 = "" Then cab0 = "V"
-        ' The trailing backslash lets image names be appended directly; an empty path becomes "\".
-        If Not chemin_image.EndsWith("\") Then chemin_image = chemin_image + "\"
+        ' The trailing separator ("\" on Windows) lets image names be appended directly; an empty path becomes "\".
+        If Not chemin_image.EndsWith(IO.Path.DirectorySeparatorChar) Then chemin_image = chemin_image + IO.Path.DirectorySeparatorChar
         Return rt
     End Function
     ''' <summary>
@@ -648,7 +651,7 @@ Module utilitaires
         ' there before this run, even when FTP is off.
         For Each localfile In My.Computer.FileSystem.GetFiles(ftpCibleLocal, Microsoft.VisualBasic.FileIO.SearchOption.SearchTopLevelOnly, "*" + extension)
             'determination de la table cible
-            typelignecurrent = localfile.Substring(localfile.LastIndexOf("\") + 1, 2)
+            typelignecurrent = IO.Path.GetFileName(localfile).Substring(0, 2)
             ' The first two letters of the file name choose the target: FA products, DM
             ' dimensions, PV sale prices, TF promotions. Any other prefix is reported and skipped.
             Select Case typelignecurrent.ToUpper
@@ -1517,6 +1520,8 @@ Module utilitaires
     Public Function setZONE(ByVal nbZone As Integer) As Integer
         Dim daparam As New pointageDataSetTableAdapters.parametresTableAdapter
         daparam.UpdateZone(nbZone)
+        ' Reloaded like setvaleur does, so creeRetourProduits reads the new count.
+        initParametres()
     End Function
     Public Function print(ByVal id As String, ByVal f As retourProduits, Optional ByVal zone As Integer = -1) As Boolean
         Dim da As New pointageDataSetTableAdapters.printTableAdapter

@@ -1,0 +1,115 @@
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.ReportSource
+Imports CrystalDecisions.Shared
+Imports System.ComponentModel
+
+''' <summary>
+''' Typed wrapper for the embedded CrystalReport1.rpt report (inventory and return sheet). Its
+''' properties expose the report's sections and parameters by position.
+''' </summary>
+Public Class CrystalReport1
+	Inherits ReportClass
+	
+	Public Sub New()
+		MyBase.New
+	End Sub
+	
+	Public Overrides Property ResourceName() As String
+		Get
+			Return "CrystalReport1.rpt"
+		End Get
+		Set
+			'Do nothing
+		End Set
+	End Property
+	
+	Public Overrides Property NewGenerator() As Boolean
+		Get
+			Return true
+		End Get
+		Set
+			'Do nothing
+		End Set
+	End Property
+	
+	Public Overrides Property FullResourceName() As String
+		Get
+			Return "WindowsApplication1.CrystalReport1.rpt"
+		End Get
+		Set
+			'Do nothing
+		End Set
+	End Property
+	
+	<Browsable(false),  _
+	 DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+	Public ReadOnly Property Section1() As CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(0)
+		End Get
+	End Property
+	
+	<Browsable(false),  _
+	 DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+	Public ReadOnly Property Section2() As CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(1)
+		End Get
+	End Property
+	
+	<Browsable(false),  _
+	 DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+	Public ReadOnly Property Section3() As CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(2)
+		End Get
+	End Property
+	
+	<Browsable(false),  _
+	 DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+	Public ReadOnly Property Section4() As CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(3)
+		End Get
+	End Property
+	
+	<Browsable(false),  _
+	 DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+	Public ReadOnly Property Section5() As CrystalDecisions.CrystalReports.Engine.Section
+		Get
+			Return Me.ReportDefinition.Sections(4)
+		End Get
+	End Property
+	
+	<Browsable(false),  _
+	 DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+	Public ReadOnly Property Parameter_NATURE() As CrystalDecisions.Shared.IParameterField
+		Get
+			Return Me.DataDefinition.ParameterFields(0)
+		End Get
+	End Property
+	
+	<Browsable(false),  _
+	 DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+	Public ReadOnly Property Parameter_id() As CrystalDecisions.Shared.IParameterField
+		Get
+			Return Me.DataDefinition.ParameterFields(1)
+		End Get
+	End Property
+	
+	<Browsable(false),  _
+	 DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+	Public ReadOnly Property Parameter_nomclient() As CrystalDecisions.Shared.IParameterField
+		Get
+			Return Me.DataDefinition.ParameterFields(2)
+		End Get
+	End Property
+	
+	<Browsable(false),  _
+	 DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)>  _
+	Public ReadOnly Property Parameter_etat() As CrystalDecisions.Shared.IParameterField
+		Get
+			Return Me.DataDefinition.ParameterFields(3)
+		End Get
+	End Property
+End Class
