@@ -1502,14 +1502,15 @@ Module utilitaires
         If suppress Then
             While boucler
                 boucler = False
-                ' Removing a row during the For Each shifts the rows after it, so the scan repeats
-                ' until a full pass removes nothing.
+                ' Removing a row during the For Each shifts the rows after it (and Mono refuses to
+                ' go on), so the scan restarts after each removal until a full pass removes nothing.
                 For Each Line As DataGridViewRow In f.GridListeProduit.Rows
                     If Line.Cells(0).Value = True Then
                         f.txtQuantite.Text -= Line.Cells(5).Value
                         f.txttotal.Text -= Line.Cells(5).Value
                         f.GridListeProduit.Rows.Remove(Line)
                         boucler = True
+                        Exit For
                     End If
                 Next
             End While
@@ -1679,7 +1680,9 @@ Module utilitaires
         Try
             ' The remote path is the ftpupload value followed directly by the file name, so that
             ' value must end with the remote separator.
-            sendFileFtp(Lit_Parametres("ftpupload") + shortfilename, inventairefichierfileFullPath, retmes)
+            ' sendFileFtp reports a failure by its result; it reaches the Catch that keeps the
+            ' "_SEND" copy.
+            If Not sendFileFtp(Lit_Parametres("ftpupload") + shortfilename, inventairefichierfileFullPath, retmes) Then Throw New IOException(retmes)
         Catch
             Dim shortfilenamesend As String
             If nature = typeretour.INVENT Then

@@ -66,6 +66,9 @@ Module Database
         Dim isNew As Boolean = Not IO.File.Exists(file)
         Db = New SqliteConnection("Data Source=" & file)
         Db.Open()
+        Db.CreateFunction("tds_now", Function() DateText(Date.Now))
+        ' no wait for the disk after each statement: the imports insert line by line
+        Check(Execute("PRAGMA synchronous = OFF", Nothing, False))
         Try
             Check(Execute("CREATE TABLE IF NOT EXISTS _procedures (name TEXT PRIMARY KEY, body TEXT)", Nothing, False))
             If isNew Then RunScript(IO.File.ReadAllText(IO.Path.Combine(AppContext.BaseDirectory, "pointage.sql")))
@@ -179,6 +182,8 @@ Module Database
 
     ''' <summary>From the column's declared type in the schema; for expressions, from the values.</summary>
     Private Function TypeOfColumn(decl As String, rows As List(Of Object()), i As Integer) As ColType
+        ' without a declared type, Microsoft.Data.Sqlite names the storage class of the first value, in capitals
+        If decl = "INTEGER" OrElse decl = "REAL" OrElse decl = "TEXT" OrElse decl = "BLOB" Then decl = ""
         Dim d As String = If(decl, "").ToLowerInvariant().Replace("[", "").Replace("]", "").Trim()
         If d.StartsWith("datetime") OrElse d = "date" OrElse d = "smalldatetime" Then Return ColType.DateTime
         If d.Contains("money") OrElse d.StartsWith("decimal") OrElse d.StartsWith("numeric") Then Return ColType.Money

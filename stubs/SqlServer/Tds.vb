@@ -244,7 +244,7 @@ Class TdsReader
                         Else
                             d = New Date(1900, 1, 1).AddDays(BitConverter.ToInt32(v, 0)).AddMilliseconds(Math.Round(BitConverter.ToUInt32(v, 4) * 10 / 3.0))
                         End If
-                        Return d.ToString(DateFormat, Globalization.CultureInfo.InvariantCulture)
+                        Return DateText(d)
                 End Select
             Case &H6A, &H6C ' DECIMALN, NUMERICN
                 U8()

@@ -5,12 +5,22 @@ Imports System.Text.RegularExpressions
 Module Translate
     ' Dates are stored everywhere as this text, so that comparisons in SQL work on them.
     Public Const DateFormat As String = "yyyy-MM-dd HH:mm:ss.fff"
-    Private Const NowSql As String = "strftime('%Y-%m-%d %H:%M:%f','now','localtime')"
+    ' GETDATE() and { fn NOW() }: a function of this program (Database.Open), so that the time is on the datetime grid
+    Private Const NowSql As String = "tds_now()"
     Private Const Opts As RegexOptions = RegexOptions.IgnoreCase
     ' Keywords that start a statement on a new line in scripts and procedure bodies (T-SQL needs no ";").
     Private ReadOnly StatementStart As New Regex("^(INSERT|UPDATE|DELETE|SELECT|CREATE|DROP|ALTER|USE)\b", Opts)
     Private ReadOnly FrDate As New Regex("^(\d{1,2})/(\d{1,2})/(\d{4})(?: (\d{1,2}):(\d{2})(?::(\d{2}))?)?$")
     Private ReadOnly IsoDate As New Regex("^\d{4}-\d{2}-\d{2}(?:[ T]\d{2}:\d{2}(?::\d{2}(?:\.\d+)?)?)?$")
+
+    ''' <summary>
+    ''' The stored text of a date, rounded as SQL Server's datetime (1/300 s), so that a value read by the
+    ''' program and sent back in an adapter's WHERE clause is found again.
+    ''' </summary>
+    Public Function DateText(d As Date) As String
+        Dim t As Double = Math.Round(d.TimeOfDay.Ticks / 10000.0 * 0.3)
+        Return d.Date.AddMilliseconds(Math.Round(t * 10 / 3)).ToString(DateFormat, Globalization.CultureInfo.InvariantCulture)
+    End Function
 
     ''' <summary>
     ''' Cuts a batch into statements: on ";" outside literals, brackets and parentheses, and in scripts
@@ -138,23 +148,25 @@ Module Translate
             d = New Date(CInt(m.Groups(3).Value), CInt(m.Groups(2).Value), CInt(m.Groups(1).Value))
             If m.Groups(4).Success Then d = d.AddHours(CInt(m.Groups(4).Value)).AddMinutes(CInt(m.Groups(5).Value))
             If m.Groups(6).Success Then d = d.AddSeconds(CInt(m.Groups(6).Value))
-            Return "'" & d.ToString(DateFormat, Globalization.CultureInfo.InvariantCulture) & "'"
+            Return "'" & DateText(d) & "'"
         End If
         If IsoDate.IsMatch(inner) AndAlso Date.TryParse(inner, Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, d) Then
-            Return "'" & d.ToString(DateFormat, Globalization.CultureInfo.InvariantCulture) & "'"
+            Return "'" & DateText(d) & "'"
         End If
         Return lit
     End Function
 
     ''' <summary>
     ''' IDENTITY column -> INTEGER PRIMARY KEY AUTOINCREMENT (any other primary key of the table becomes
-    ''' UNIQUE); (max) sizes dropped.
+    ''' UNIQUE); (max) sizes dropped; text columns without case.
     ''' </summary>
     Private Function CreateTable(s As String) As String
         s = Regex.Replace(s, "\(\s*max\s*\)", "", Opts)
+        ' text compares without case, as with SQL Server's default collation
+        s = Regex.Replace(s, "\b((n?var)?n?char|n?text)\b(\s*\(\s*\d+\s*\))?", "$0 COLLATE NOCASE", Opts)
         Dim ident As New Regex("(\[\w+\]|\w+)\s+\[?\w+\]?\s+IDENTITY\s*(\(\s*\d+\s*,\s*\d+\s*\))?(\s+NOT\s+NULL)?(\s+PRIMARY\s+KEY)?", Opts)
         If ident.IsMatch(s) Then
-            s = ident.Replace(s, "$1 INTEGER #PK#", 1)
+            s = ident.Replace(s, "$1 integer #PK#", 1)
             s = Regex.Replace(s, "\bPRIMARY\s+KEY\b", "UNIQUE", Opts)
             s = s.Replace("#PK#", "PRIMARY KEY AUTOINCREMENT")
         End If
