@@ -7,7 +7,7 @@
 set -eu
 here=$(cd "$(dirname "$0")" && pwd)
 db=${1:-/tmp/pointage/pointage.db}
-mkdir -p /tmp/pointage/import /tmp/pointage/export /tmp/pointage/mail \
+mkdir -p /tmp/pointage/import /tmp/pointage/export /tmp/pointage/mail/new /tmp/pointage/mail/cur /tmp/pointage/mail/tmp \
          /tmp/pointage/ftp/descente /tmp/pointage/ftp/descente_back /tmp/pointage/ftp/remonte /tmp/pointage/ftp/test
 [ -f /tmp/pointage/ftp/test/test.txt ] || echo "test ftp" > /tmp/pointage/ftp/test/test.txt
 

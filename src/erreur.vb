@@ -65,7 +65,8 @@ Public Class erreur
         reponse.Close()
         pieceJointe = New Net.Mail.Attachment(nomficErreur)
         ' construction du mail    
-        mail = New Net.Mail.MailMessage(MailFrom, MailTo)
+        ' An empty body rather than none: Mono's SmtpClient cannot send attachments without one.
+        mail = New Net.Mail.MailMessage(MailFrom, MailTo) With {.Body = ""}
         mail.Attachments.Add(pieceJointe)
         SmtpMail.Host = SMTPSERveur
         Try

@@ -1,12 +1,14 @@
 Public Class retourProduits
-    ' Tag holds the typeretour (INVENT, RET, RETDEF) set by the sales screen's menu before Show.
+    ' The sales screen's menu sets Tag to the typeretour (INVENT, RET, RETDEF) before Show. It is
+    ' kept at load, since setControl then stores the window's label id in Tag.
+    Dim nature As typeretour
 
     Private Sub retourProduits_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        initRetourProduits(Me, Me.Tag)
+        nature = Me.Tag
+        initRetourProduits(Me, nature)
     End Sub
 
     Private Sub btnCreer_Click(sender As Object, e As EventArgs) Handles btnCreer.Click
-        Dim nature As typeretour = Me.Tag
         Dim suffixe As String
         If nature = typeretour.INVENT Then
             ' decode splits the id on "_", so the inventory name must pass filtre.
@@ -59,29 +61,29 @@ Public Class retourProduits
     End Sub
 
     Private Sub btnSave_Click(sender As Object, e As EventArgs) Handles btnSave.Click
-        Sauvegarder(Me, Me.Tag)
+        Sauvegarder(Me, nature)
     End Sub
 
     Private Sub btnPrint_Click(sender As Object, e As EventArgs) Handles btnPrint.Click
         ' The sheet shows the lines of the zone on screen.
-        Sauvegarder(Me, Me.Tag)
+        Sauvegarder(Me, nature)
         print(TxtIdRetour.Text, Me, selectZone.Value)
-        impression_retour.Tag = Me.Tag
+        impression_retour.Tag = nature
         impression_retour.ShowDialog()
     End Sub
 
     Private Sub btnValider_Click(sender As Object, e As EventArgs) Handles btnValider.Click
         ' impression_retour runs traitement (file, FTP, PDF, mail) for the validated document.
-        Sauvegarder(Me, Me.Tag)
+        Sauvegarder(Me, nature)
         valide(Me)
         print(TxtIdRetour.Text, Me)
-        impression_retour.Tag = Me.Tag
+        impression_retour.Tag = nature
         impression_retour.ShowDialog()
         Me.Close()
     End Sub
 
     Private Sub btnAnnuler_Click(sender As Object, e As EventArgs) Handles btnAnnuler.Click
-        annulerRetour(Me, TxtIdRetour.Text, Me.Tag)
+        annulerRetour(Me, TxtIdRetour.Text, nature)
         Me.Close()
     End Sub
 

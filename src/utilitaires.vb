@@ -1464,7 +1464,8 @@ Module utilitaires
             dbrow = f.GridListeProduit.Rows(row)
             'stockage en ligne retour membre
             Try
-                daligne.InsertLine(f.TxtIdRetour.Text, row + 1, dbrow.Cells(6).Value, dbrow.Cells(5).Value, dbrow.Cells(7).Value)
+                ' The grid holds the quantity and zone as text; CInt gives the Integer? parameters a number.
+                daligne.InsertLine(f.TxtIdRetour.Text, row + 1, dbrow.Cells(6).Value, CInt(dbrow.Cells(5).Value), CInt(dbrow.Cells(7).Value))
             Catch ex As Exception
                 ErrBB(CodeMessage.majBDDNOK, ApplicationAction.MAJBDD, ftpAction.MAJBDD, "", "", nature.ToString + " sauvegarde", ex, True, NiveauLOG.UN)
                 Return False
@@ -1543,7 +1544,7 @@ Module utilitaires
 
 
                 Try
-                    da.Insert(0, id, row + 1, dbrow.Cells(6).Value, dbrow.Cells(5).Value, dbrow.Cells(7).Value)
+                    da.Insert(0, id, row + 1, dbrow.Cells(6).Value, CInt(dbrow.Cells(5).Value), CInt(dbrow.Cells(7).Value))
                 Catch ex As Exception
                     ErrBB(CodeMessage.majBDDNOK, ApplicationAction.MAJBDD, ftpAction.MAJBDD, "", "", "sauvegarde Print", ex, True, NiveauLOG.UN)
                     Return False
@@ -1848,7 +1849,8 @@ Module utilitaires
         cc = cc.Replace(";", ",")
         MyMessage = New System.Net.Mail.MailMessage(from, vers)
         MyMessage.Subject = subject
-        MyMessage.Body = body
+        ' An empty body rather than none: Mono's SmtpClient cannot send attachments without one.
+        MyMessage.Body = If(body, "")
         ' MAIL_CC must not be empty, because adding an empty address string throws.
         MyMessage.CC.Add(cc)
         'Traitement du tableau contenant les fichiers attachés

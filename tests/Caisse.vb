@@ -138,7 +138,8 @@ Partial Public Class Travaux
         Dim avant = NombreVentes()
         ' No reference chosen: a message, and nothing is sold.
         Programme.Lance(Sub() Ecran().BtnManuel.PerformClick())
-        Programme.Fait(Sub() Programme.Attend(Of saisiemanuelle)().BtnOK.PerformClick())
+        Dim vide = Programme.Attend(Of saisiemanuelle)()
+        Programme.Fait(Sub() vide.BtnOK.PerformClick())
         Assert.Equal("il faut sélectionner une référence, une taille et une couleur", Programme.Messages.Last())
         Programme.AttendQue(Function() Programme.Ouverte(Of saisiemanuelle)() Is Nothing, 30)
         Programme.Lance(Sub() Ecran().BtnManuel.PerformClick())
@@ -152,5 +153,79 @@ Partial Public Class Travaux
         Programme.AttendQue(Function() Programme.Ouverte(Of saisiemanuelle)() Is Nothing, 30)
         Assert.Equal(avant + 1, NombreVentes())
         Assert.Equal("3000000000035", CStr(DerniereVente("codebarre")))
+    End Sub
+
+    <Fact>
+    Public Sub T08_J6_VoirLesEncaissements()
+        Programme.Lance(Sub() Ecran().encours.PerformClick())
+        Dim totaux = Programme.Attend(Of VisuCaisseGlobal)()
+        ' Sold 49,90 19,90 59,90 35,50 19,90; returned 49,90.
+        Programme.Sur(Sub()
+                          Assert.Equal(utilitaires.lit_libelle(60000), totaux.Text)
+                          Assert.Equal("5", totaux.articlesVendus.Text)
+                          Assert.Equal("1", totaux.ArticleRetour.Text)
+                          Assert.Equal("4", totaux.ArticleTotal.Text)
+                          Assert.Equal(Format(185.1D, "C"), totaux.montantvendus.Text)
+                          Assert.Equal(Format(49.9D, "C"), totaux.montantRetour.Text)
+                          Assert.Equal(Format(135.2D, "C"), totaux.montant.Text)
+                      End Sub)
+        Programme.Lance(Sub() totaux.btndetail.PerformClick())
+        Dim detail = Programme.Attend(Of DetailCaisse)()
+        Programme.Sur(Sub() Assert.Equal(6, detail.Ventescompletes.Rows.Count))
+        ' The ticket preview.
+        Programme.Lance(Sub() detail.BtnImprimer.PerformClick())
+        Dim ticket = Programme.Attend(Of impression_ticket)()
+        Programme.Sur(Sub()
+                          Dim texte = ticket.visu_ticket.Controls(0).Text
+                          Assert.Contains("001", texte)
+                          Assert.Contains("3000000000059", texte)
+                          ticket.Close()
+                      End Sub)
+        ' Delete the return line, after the question.
+        Programme.Reponses.Enqueue("Yes")
+        Programme.Fait(Sub()
+                           Dim ligne = detail.Ventescompletes.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(8).Value) = -1)
+                           detail.Ventescompletes.CurrentCell = ligne.Cells(1)
+                           detail.btnSupprimer.PerformClick()
+                       End Sub)
+        Assert.Contains(utilitaires.lit_libelle(70013), Programme.Messages.Last())
+        Assert.Equal(0, CInt(Valeur("SELECT COUNT(*) FROM ventes WHERE quantite = -1")))
+        Programme.Sur(Sub()
+                          Assert.Equal(5, detail.Ventescompletes.Rows.Count)
+                          Assert.Equal("0", totaux.ArticleRetour.Text)
+                          detail.Close()
+                          totaux.btnCloture.PerformClick()
+                      End Sub)
+        Programme.AttendQue(Function() Programme.Ouverte(Of VisuCaisseGlobal)() Is Nothing, 30)
+    End Sub
+
+    <Fact>
+    Public Sub T18_J14_QuitterLeProgramme()
+        ' While the till is open, closing the sales screen asks first; No keeps it open.
+        Programme.Reponses.Enqueue("No")
+        Programme.Fait(Sub() Ecran().Close())
+        Assert.Equal(utilitaires.lit_libelle(50020), Programme.Messages.Last())
+        Assert.NotNull(Ecran())
+        Assert.False(Programme.Termine)
+    End Sub
+
+    <Fact>
+    Public Sub T19_J7_FermerLaCaisse()
+        Dim caisse = globals.Caisse
+        Programme.Reponses.Enqueue("Yes")
+        Programme.Lance(Sub() Ecran().btncloture.PerformClick())
+        Dim totaux = Programme.Attend(Of VisuCaisseGlobal)()
+        Assert.Equal(utilitaires.lit_libelle(50019), Programme.Messages.Last())
+        Programme.Lance(Sub() totaux.btnCloture.PerformClick())
+        Dim ticket = Programme.Attend(Of impression_ticket)()
+        Programme.Sur(Sub() ticket.Close())
+        Programme.AttendQue(Function() Programme.Termine, 120)
+        ' The day's ticket, the log sent, the session closed, every sale exported.
+        Dim jour = Now.ToString("yyyyMMdd")
+        Assert.StartsWith("%PDF", File.ReadAllText(Path.Combine(utilitaires.getvaleur("ftpRetourLocal"), jour & ".pdf")))
+        Assert.True(File.Exists(Path.Combine(FTP, "remonte", "001_" & jour & ".log")))
+        Assert.Equal(0, CInt(Valeur("SELECT ouvert FROM caisses WHERE compteur = @p0", caisse)))
+        Assert.NotNull(Valeur("SELECT date_fermeture FROM caisses WHERE compteur = @p0 AND date_fermeture IS NOT NULL", caisse))
+        Assert.Equal(0, CInt(Valeur("SELECT COUNT(*) FROM ventes WHERE export = 0")))
     End Sub
 End Class

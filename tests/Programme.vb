@@ -16,6 +16,7 @@ Public Class Programme
     Public Shared Sub Demarre()
         ui = New Thread(Sub() WindowsApplication1.My.MyApplication.Main(New String() {}))
         ui.SetApartmentState(ApartmentState.STA)
+        ui.IsBackground = True
         ui.Start()
         AttendQue(Function() Principal() IsNot Nothing AndAlso Sur(Function() Principal().cab.Enabled), 300)
     End Sub
@@ -83,7 +84,8 @@ Public Class Programme
     Public Shared Sub AttendQue(condition As Func(Of Boolean), secondes As Integer)
         Dim limite = Now.AddSeconds(secondes)
         Do Until condition()
-            If Now > limite Then Throw New TimeoutException("le programme ne répond pas; messages : " & String.Join(" | ", Messages))
+            If Now > limite Then Throw New TimeoutException("le programme ne répond pas; fenêtres : " &
+                String.Join(", ", Application.OpenForms.Cast(Of Form)().Select(Function(x) x.GetType().Name & If(x.Visible, "", " (cachée)"))) & "; messages : " & String.Join(" | ", Messages))
             Repond()
             Thread.Sleep(100)
         Loop
