@@ -137,27 +137,25 @@ Partial Public Class Travaux
     Public Sub T07_J5_ChoisirUnProduitALaMain()
         Dim avant = NombreVentes()
         ' No reference chosen: a message, and nothing is sold.
-        Programme.Lance(Sub() Ecran().BtnManuel.PerformClick())
+        Programme.Ouvre(Sub() Ecran().BtnManuel.PerformClick())
         Dim vide = Programme.Attend(Of saisiemanuelle)()
-        Programme.Fait(Sub() vide.BtnOK.PerformClick())
+        Programme.Ferme(Sub() vide.BtnOK.PerformClick())
         Assert.Equal("il faut sélectionner une référence, une taille et une couleur", Programme.Messages.Last())
-        Programme.AttendQue(Function() Programme.Ouverte(Of saisiemanuelle)() Is Nothing, 30)
-        Programme.Lance(Sub() Ecran().BtnManuel.PerformClick())
+        Programme.Ouvre(Sub() Ecran().BtnManuel.PerformClick())
         Dim choix = Programme.Attend(Of saisiemanuelle)()
-        Programme.Fait(Sub()
-                           choix.Reference.SelectedIndex = choix.Reference.FindStringExact("JUPE01")
-                           choix.Taille.SelectedIndex = choix.Taille.FindStringExact("T38")
-                           choix.Couleur.SelectedIndex = choix.Couleur.FindStringExact("RGE")
-                           choix.BtnOK.PerformClick()
-                       End Sub)
-        Programme.AttendQue(Function() Programme.Ouverte(Of saisiemanuelle)() Is Nothing, 30)
+        Programme.Ferme(Sub()
+                            choix.Reference.SelectedIndex = choix.Reference.FindStringExact("JUPE01")
+                            choix.Taille.SelectedIndex = choix.Taille.FindStringExact("T38")
+                            choix.Couleur.SelectedIndex = choix.Couleur.FindStringExact("RGE")
+                            choix.BtnOK.PerformClick()
+                        End Sub)
         Assert.Equal(avant + 1, NombreVentes())
         Assert.Equal("3000000000035", CStr(DerniereVente("codebarre")))
     End Sub
 
     <Fact>
     Public Sub T08_J6_VoirLesEncaissements()
-        Programme.Lance(Sub() Ecran().encours.PerformClick())
+        Programme.Ouvre(Sub() Ecran().encours.PerformClick())
         Dim totaux = Programme.Attend(Of VisuCaisseGlobal)()
         ' Sold 49,90 19,90 59,90 35,50 19,90; returned 49,90.
         Programme.Sur(Sub()
@@ -169,18 +167,18 @@ Partial Public Class Travaux
                           Assert.Equal(Format(49.9D, "C"), totaux.montantRetour.Text)
                           Assert.Equal(Format(135.2D, "C"), totaux.montant.Text)
                       End Sub)
-        Programme.Lance(Sub() totaux.btndetail.PerformClick())
+        Programme.Ouvre(Sub() totaux.btndetail.PerformClick())
         Dim detail = Programme.Attend(Of DetailCaisse)()
         Programme.Sur(Sub() Assert.Equal(6, detail.Ventescompletes.Rows.Count))
         ' The ticket preview.
-        Programme.Lance(Sub() detail.BtnImprimer.PerformClick())
+        Programme.Ouvre(Sub() detail.BtnImprimer.PerformClick())
         Dim ticket = Programme.Attend(Of impression_ticket)()
         Programme.Sur(Sub()
                           Dim texte = ticket.visu_ticket.Controls(0).Text
                           Assert.Contains("001", texte)
                           Assert.Contains("3000000000059", texte)
-                          ticket.Close()
                       End Sub)
+        Programme.Ferme(Sub() ticket.Close())
         ' Delete the return line, after the question.
         Programme.Reponses.Enqueue("Yes")
         Programme.Fait(Sub()
@@ -193,10 +191,9 @@ Partial Public Class Travaux
         Programme.Sur(Sub()
                           Assert.Equal(5, detail.Ventescompletes.Rows.Count)
                           Assert.Equal("0", totaux.ArticleRetour.Text)
-                          detail.Close()
-                          totaux.btnCloture.PerformClick()
                       End Sub)
-        Programme.AttendQue(Function() Programme.Ouverte(Of VisuCaisseGlobal)() Is Nothing, 30)
+        Programme.Ferme(Sub() detail.Close())
+        Programme.Ferme(Sub() totaux.btnCloture.PerformClick())
     End Sub
 
     <Fact>
@@ -213,12 +210,12 @@ Partial Public Class Travaux
     Public Sub T19_J7_FermerLaCaisse()
         Dim caisse = globals.Caisse
         Programme.Reponses.Enqueue("Yes")
-        Programme.Lance(Sub() Ecran().btncloture.PerformClick())
+        Programme.Ouvre(Sub() Ecran().btncloture.PerformClick())
         Dim totaux = Programme.Attend(Of VisuCaisseGlobal)()
         Assert.Equal(utilitaires.lit_libelle(50019), Programme.Messages.Last())
-        Programme.Lance(Sub() totaux.btnCloture.PerformClick())
+        Programme.Ouvre(Sub() totaux.btnCloture.PerformClick())
         Dim ticket = Programme.Attend(Of impression_ticket)()
-        Programme.Sur(Sub() ticket.Close())
+        Programme.Ferme(Sub() ticket.Close())
         Programme.AttendQue(Function() Programme.Termine, 120)
         ' The day's ticket, the log sent, the session closed, every sale exported.
         Dim jour = Now.ToString("yyyyMMdd")

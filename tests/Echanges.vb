@@ -38,7 +38,7 @@ Partial Public Class Travaux
     <Fact>
     Public Sub T11_J10_LireEtEnvoyerLeJournal()
         Dim avant = Directory.GetFiles("/tmp/pointage/mail/new").Length
-        Programme.Lance(Sub() Ecran().feu.PerformClick())
+        Programme.Ouvre(Sub() Ecran().feu.PerformClick())
         Dim journal = Programme.Attend(Of erreur)()
         Dim niveau0 As Integer, niveau1 As Integer
         Programme.Sur(Sub()
@@ -58,7 +58,7 @@ Partial Public Class Travaux
         Assert.Contains("To: " & utilitaires.getvaleur("MailToErreur"), mail)
         Assert.Contains("attachment", mail)
         Assert.Contains("journal_", mail)
-        Programme.Sur(Sub() journal.Close())
+        Programme.Ferme(Sub() journal.Close())
     End Sub
 
     <Fact>
@@ -81,9 +81,9 @@ Partial Public Class Travaux
 
     <Fact>
     Public Sub T16_J6_LigneExporteeNonSupprimee()
-        Programme.Lance(Sub() Ecran().encours.PerformClick())
+        Programme.Ouvre(Sub() Ecran().encours.PerformClick())
         Dim totaux = Programme.Attend(Of VisuCaisseGlobal)()
-        Programme.Lance(Sub() totaux.btndetail.PerformClick())
+        Programme.Ouvre(Sub() totaux.btndetail.PerformClick())
         Dim detail = Programme.Attend(Of DetailCaisse)()
         Dim lignes = Programme.Sur(Function() detail.Ventescompletes.Rows.Count)
         Programme.Fait(Sub()
@@ -93,10 +93,9 @@ Partial Public Class Travaux
         Assert.Equal(utilitaires.lit_libelle(70012), Programme.Messages.Last())
         Programme.Sur(Sub()
                           Assert.Equal(lignes, detail.Ventescompletes.Rows.Count)
-                          detail.Close()
-                          totaux.btnCloture.PerformClick()
                       End Sub)
-        Programme.AttendQue(Function() Programme.Ouverte(Of VisuCaisseGlobal)() Is Nothing, 30)
+        Programme.Ferme(Sub() detail.Close())
+        Programme.Ferme(Sub() totaux.btnCloture.PerformClick())
     End Sub
 
     <Fact>

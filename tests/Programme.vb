@@ -45,7 +45,7 @@ Public Class Programme
 
     ''' <summary>Runs f on the UI thread and returns its result.</summary>
     Public Shared Function Sur(Of T)(f As Func(Of T)) As T
-        Dim cible As Form = Application.OpenForms.Cast(Of Form)().Last(Function(x) x.IsHandleCreated)
+        Dim cible As Form = If(CType(Principal(), Form), Application.OpenForms.Cast(Of Form)().Last(Function(x) x.IsHandleCreated))
         Return CType(cible.Invoke(f), T)
     End Function
 
@@ -56,18 +56,37 @@ Public Class Programme
             End Function)
     End Sub
 
-    ''' <summary>Starts a on the UI thread and returns at once (for an action that opens a modal form).</summary>
-    Public Shared Function Lance(a As Action) As ManualResetEvent
+    ''' <summary>Starts a on the UI thread and returns at once.</summary>
+    Private Shared Function Lance(a As Action) As ManualResetEvent
         Dim fini As New ManualResetEvent(False)
         Principal().BeginInvoke(New Action(Sub()
                                                Try
                                                    a()
+                                               Catch ex As Exception
+                                                   Messages.Add("exception : " & ex.ToString())
                                                Finally
                                                    fini.Set()
                                                End Try
                                            End Sub))
         Return fini
     End Function
+
+    Private Shared ReadOnly Ouvertures As New Stack(Of ManualResetEvent)
+
+    ''' <summary>Starts a, which opens a modal form, and returns at once.</summary>
+    Public Shared Sub Ouvre(a As Action)
+        Ouvertures.Push(Lance(a))
+    End Sub
+
+    ''' <summary>
+    ''' Runs a, which closes the last modal form opened by Ouvre, and waits until the action that
+    ''' opened it has ended (so that the next action does not run inside its modal loop).
+    ''' </summary>
+    Public Shared Sub Ferme(a As Action)
+        Fait(a)
+        Dim fini = Ouvertures.Pop()
+        AttendQue(Function() fini.WaitOne(0), 60)
+    End Sub
 
     ''' <summary>Runs a on the UI thread, answering dialogs meanwhile, and returns when it is done.</summary>
     Public Shared Sub Fait(a As Action, Optional secondes As Integer = 120)

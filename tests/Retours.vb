@@ -22,10 +22,10 @@ Partial Public Class Travaux
     ''' <summary>Validates the document; the sheet opens and is closed, and so is the screen.</summary>
     Private Shared Function Valide(f As retourProduits) As String
         Dim id = Programme.Sur(Function() f.TxtIdRetour.Text)
-        Programme.Lance(Sub() f.btnValider.PerformClick())
+        Programme.Ouvre(Sub() f.btnValider.PerformClick())
         Dim feuille = Programme.Attend(Of impression_retour)()
-        Programme.Sur(Sub() feuille.Close())
-        Programme.AttendQue(Function() Programme.Ouverte(Of retourProduits)() Is Nothing, 60)
+        Programme.Ferme(Sub() feuille.Close())
+        Assert.Null(Programme.Ouverte(Of retourProduits)())
         Return id
     End Function
 
@@ -59,12 +59,12 @@ Partial Public Class Travaux
                           Assert.Equal("3", f.txttotal.Text)
                       End Sub)
         ' Count three more of the zone 2 line.
-        Programme.Lance(Sub() f.GridListeProduit.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.GridListeProduit, {New DataGridViewCellEventArgs(1, 2)}))
+        Programme.Ouvre(Sub() f.GridListeProduit.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.GridListeProduit, {New DataGridViewCellEventArgs(1, 2)}))
         Dim quantite = Programme.Attend(Of Inventaire_Retour_Ligne_Menu)()
-        Programme.Fait(Sub()
-                           quantite.txtadd.Text = "3"
-                           quantite.btnValider.PerformClick()
-                       End Sub)
+        Programme.Ferme(Sub()
+                            quantite.txtadd.Text = "3"
+                            quantite.btnValider.PerformClick()
+                        End Sub)
         ' Tick the second line of zone 1 and delete it.
         Programme.Fait(Sub()
                            f.selectZone.Value = 1
@@ -80,15 +80,15 @@ Partial Public Class Travaux
         Assert.Equal(2, Lignes(id))
         Assert.Equal(4, CInt(Valeur("SELECT quantite FROM retour_inventaire_ligne WHERE id = @p0 AND codebarre = @p1", id, "3000000000059")))
         ' The sheet of the zone shown, not yet validated.
-        Programme.Lance(Sub() f.btnPrint.PerformClick())
+        Programme.Ouvre(Sub() f.btnPrint.PerformClick())
         Dim feuille = Programme.Attend(Of impression_retour)()
         Programme.Sur(Sub()
                           Dim texte = feuille.CrystalReportViewer1.Controls(0).Text
                           Assert.Contains("en cours", texte)
                           Assert.Contains("3000000000011", texte)
                           Assert.DoesNotContain("3000000000059", texte)
-                          feuille.Close()
                       End Sub)
+        Programme.Ferme(Sub() feuille.Close())
         Dim mails = Directory.GetFiles("/tmp/pointage/mail/new").Length
         Valide(f)
         ' The file for the head office, the PDF sheet and the mail.
