@@ -44,10 +44,10 @@ Partial Public Class Travaux
     Public Sub T01_J1_OuvrirLaCaisse()
         ' A new session, its data imported from the FTP files, which moved to the back folder.
         Assert.Equal(1, CInt(Valeur("SELECT COUNT(*) FROM caisses WHERE ouvert = 1 AND date_fermeture IS NULL")))
-        Assert.Equal(6, CInt(Valeur("SELECT COUNT(*) FROM produits")))
+        Assert.Equal(7, CInt(Valeur("SELECT COUNT(*) FROM produits")))
         Assert.Equal(5, CInt(Valeur("SELECT COUNT(*) FROM dimension")))
         ' PV lines of another tariff and <ACTUEL> lines are left out; the TF event PB too.
-        Assert.Equal(6, CInt(Valeur("SELECT COUNT(*) FROM prix_vente")))
+        Assert.Equal(7, CInt(Valeur("SELECT COUNT(*) FROM prix_vente")))
         Assert.Equal(2, CInt(Valeur("SELECT COUNT(*) FROM promotions")))
         Assert.Equal(1, CInt(Valeur("SELECT COUNT(*) FROM promotions_exceptions WHERE code_evenement = @p0 AND stock = @p1", "EXCEP", "001")))
         Assert.Empty(Directory.GetFiles(Path.Combine(FTP, "descente")))
@@ -194,6 +194,14 @@ Partial Public Class Travaux
                       End Sub)
         Programme.Ferme(Sub() detail.Close())
         Programme.Ferme(Sub() totaux.btnCloture.PerformClick())
+    End Sub
+
+    <Fact>
+    Public Sub T08b_J2_CodeBarreA12Chiffres()
+        ' With CAB0 = V, a 12-digit code starting with 00000 is completed with a leading 0.
+        Scanne("000001234567")
+        Assert.Equal("0000001234567", CStr(DerniereVente("codebarre")))
+        Assert.Equal(5D, CDec(DerniereVente("PV_TTC")))
     End Sub
 
     <Fact>

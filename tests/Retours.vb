@@ -107,6 +107,27 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
+    Public Sub T12b_J11_NomsRefuses()
+        ' A name with "_" (the id's separator) is refused, and so is a name already used today.
+        Dim f = OuvreDocument(Function() Ecran().Inventaire)
+        Dim entetes = CInt(Valeur("SELECT COUNT(*) FROM retour_inventaire_entete"))
+        Programme.Fait(Sub()
+                           f.TxtIdRetour.Text = "RAYON_B"
+                           f.btnCreer.PerformClick()
+                       End Sub)
+        Programme.Fait(Sub()
+                           f.TxtIdRetour.Text = "RAYON A"
+                           f.btnCreer.PerformClick()
+                       End Sub)
+        Assert.Equal(utilitaires.lit_libelle(90014), Programme.Messages.Last())
+        Assert.Equal(entetes, CInt(Valeur("SELECT COUNT(*) FROM retour_inventaire_entete")))
+        Programme.Fait(Sub()
+                           Assert.True(f.btnCreer.Visible)
+                           f.btnQuitter.PerformClick()
+                       End Sub)
+    End Sub
+
+    <Fact>
     Public Sub T13_J12_RetournerDesArticles()
         Dim f = OuvreDocument(Function() Ecran().Retour)
         Programme.Fait(Sub() f.btnCreer.PerformClick())
