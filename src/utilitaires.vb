@@ -269,7 +269,7 @@ Module utilitaires
         If format_produit = "" Then format_produit = "V1.0"
         If unix = "" Then unix = "/"
         If cab0 = "" Then cab0 = "V"
-        ' The trailing separator ("\" on Windows) lets image names be appended directly; an empty path becomes "\".
+        ' The trailing separator ("\" on Windows) lets image names be appended directly; an empty path becomes the separator alone.
         If Not chemin_image.EndsWith(IO.Path.DirectorySeparatorChar) Then chemin_image = chemin_image + IO.Path.DirectorySeparatorChar
         Return rt
     End Function
