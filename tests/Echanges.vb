@@ -11,9 +11,12 @@ Partial Public Class Travaux
 
     <Fact>
     Public Sub T09_J8_DescendreLesDonnees()
-        ' A known barcode gets its new description, a new one is added.
-        Depose("FA_002.txt")
+        ' A known barcode gets its new description, a new one is added; a new standard price
+        ' replaces the earlier one of the same reference, tariff, event and store.
+        Depose("FA_002.txt", "PV_002.txt")
         Programme.Fait(Sub() Ecran().Descente.PerformClick())
+        Assert.Equal("45.00", CStr(Valeur("SELECT prix_vente FROM prix_vente WHERE reference_produit = @p0 AND code_evenement_promo = @p1", "ROBE01", "STD")))
+        Assert.Equal(7, CInt(Valeur("SELECT COUNT(*) FROM prix_vente")))
         Assert.Equal("Jupe plissee", CStr(Valeur("SELECT description FROM produits WHERE cab = @p0", "3000000000035")))
         Assert.Equal("SAC01", CStr(Valeur("SELECT reference FROM produits WHERE cab = @p0", "3000000000073")))
         Assert.True(File.Exists(Path.Combine(FTP, "descente_back", "FA_002.txt")))
@@ -99,7 +102,22 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T17_FtpEnPanne()
+    Public Sub T17_J1_TestFtp()
+        ' The test run when an open session is resumed: the test file comes down (and is removed),
+        ' or the server does not answer.
+        Assert.True(utilitaires.testftp(True))
+        Assert.False(File.Exists(globals.ftpLocalTestFile))
+        Dim hote = globals.ftpHost
+        globals.ftpHost = "127.0.0.2"
+        Try
+            Assert.False(utilitaires.testftp(True))
+        Finally
+            globals.ftpHost = hote
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub T17b_FtpEnPanne()
         ' The FTP server does not answer: red light, and the sales stay to be exported.
         Scanne("3000000000011")
         Dim hote = globals.ftpHost
