@@ -703,7 +703,9 @@ afficheprix:
 
                         ' cabfixe is used because cab is emptied once a scan is recorded, while
                         ' cabfixe still shows the code of the last product found.
-                        ventesadapter.Insert(cabfixe.Text, Now, signe, 0, globals.caisse, CType(inputprix.Replace(",", "."), Decimal))
+                        ' As in cab_LostFocus, a dot becomes the comma of the French culture the
+                        ' conversion follows, so "12.50" and "12,50" both give 12.5.
+                        ventesadapter.Insert(cabfixe.Text, Now, signe, 0, globals.caisse, CType(inputprix.Replace(".", ","), Decimal))
                         indexvente.Text = ventesadapter.Indexvente
                         prix.Text = inputprix
 

@@ -131,6 +131,12 @@ Partial Public Class Travaux
         Programme.Fait(Sub() Ecran().Btnchangeprix.PerformClick())
         Assert.Equal("la valeur abc n'est pas un prix", Programme.Messages.Last())
         Assert.Equal(35.5D, CDec(DerniereVente("PV_TTC")))
+        ' No sale recorded for the last scan (zero price): the price given makes a new sale.
+        Scanne("3000000000042")
+        Programme.Reponses.Enqueue("12,50")
+        Programme.Fait(Sub() Ecran().Btnchangeprix.PerformClick())
+        Assert.Equal("3000000000042", CStr(DerniereVente("codebarre")))
+        Assert.Equal(12.5D, CDec(DerniereVente("PV_TTC")))
     End Sub
 
     <Fact>
@@ -157,19 +163,19 @@ Partial Public Class Travaux
     Public Sub T08_J6_VoirLesEncaissements()
         Programme.Ouvre(Sub() Ecran().encours.PerformClick())
         Dim totaux = Programme.Attend(Of VisuCaisseGlobal)()
-        ' Sold 49,90 19,90 59,90 35,50 19,90; returned 49,90.
+        ' Sold 49,90 19,90 59,90 35,50 12,50 19,90; returned 49,90.
         Programme.Sur(Sub()
                           Assert.Equal(utilitaires.lit_libelle(60000), totaux.Text)
-                          Assert.Equal("5", totaux.articlesVendus.Text)
+                          Assert.Equal("6", totaux.articlesVendus.Text)
                           Assert.Equal("1", totaux.ArticleRetour.Text)
-                          Assert.Equal("4", totaux.ArticleTotal.Text)
-                          Assert.Equal(Format(185.1D, "C"), totaux.montantvendus.Text)
+                          Assert.Equal("5", totaux.ArticleTotal.Text)
+                          Assert.Equal(Format(197.6D, "C"), totaux.montantvendus.Text)
                           Assert.Equal(Format(49.9D, "C"), totaux.montantRetour.Text)
-                          Assert.Equal(Format(135.2D, "C"), totaux.montant.Text)
+                          Assert.Equal(Format(147.7D, "C"), totaux.montant.Text)
                       End Sub)
         Programme.Ouvre(Sub() totaux.btndetail.PerformClick())
         Dim detail = Programme.Attend(Of DetailCaisse)()
-        Programme.Sur(Sub() Assert.Equal(6, detail.Ventescompletes.Rows.Count))
+        Programme.Sur(Sub() Assert.Equal(7, detail.Ventescompletes.Rows.Count))
         ' The ticket preview.
         Programme.Ouvre(Sub() detail.BtnImprimer.PerformClick())
         Dim ticket = Programme.Attend(Of impression_ticket)()
@@ -189,7 +195,7 @@ Partial Public Class Travaux
         Assert.Contains(utilitaires.lit_libelle(70013), Programme.Messages.Last())
         Assert.Equal(0, CInt(Valeur("SELECT COUNT(*) FROM ventes WHERE quantite = -1")))
         Programme.Sur(Sub()
-                          Assert.Equal(5, detail.Ventescompletes.Rows.Count)
+                          Assert.Equal(6, detail.Ventescompletes.Rows.Count)
                           Assert.Equal("0", totaux.ArticleRetour.Text)
                       End Sub)
         Programme.Ferme(Sub() detail.Close())
