@@ -143,12 +143,10 @@ Partial Public Class Travaux
     Public Sub T07_J5_ChoisirUnProduitALaMain()
         Dim avant = NombreVentes()
         ' No reference chosen: a message, and nothing is sold.
-        Programme.Ouvre(Sub() Ecran().BtnManuel.PerformClick())
-        Dim vide = Programme.Attend(Of saisiemanuelle)()
+        Dim vide = Programme.Ouvre(Of saisiemanuelle)(Sub() Ecran().BtnManuel.PerformClick())
         Programme.Ferme(Sub() vide.BtnOK.PerformClick())
         Assert.Equal("il faut sélectionner une référence, une taille et une couleur", Programme.Messages.Last())
-        Programme.Ouvre(Sub() Ecran().BtnManuel.PerformClick())
-        Dim choix = Programme.Attend(Of saisiemanuelle)()
+        Dim choix = Programme.Ouvre(Of saisiemanuelle)(Sub() Ecran().BtnManuel.PerformClick())
         Programme.Ferme(Sub()
                             choix.Reference.SelectedIndex = choix.Reference.FindStringExact("JUPE01")
                             choix.Taille.SelectedIndex = choix.Taille.FindStringExact("T38")
@@ -161,8 +159,7 @@ Partial Public Class Travaux
 
     <Fact>
     Public Sub T08_J6_VoirLesEncaissements()
-        Programme.Ouvre(Sub() Ecran().encours.PerformClick())
-        Dim totaux = Programme.Attend(Of VisuCaisseGlobal)()
+        Dim totaux = Programme.Ouvre(Of VisuCaisseGlobal)(Sub() Ecran().encours.PerformClick())
         ' Sold 49,90 19,90 59,90 35,50 12,50 19,90; returned 49,90.
         Programme.Sur(Sub()
                           Assert.Equal(utilitaires.lit_libelle(60000), totaux.Text)
@@ -173,12 +170,10 @@ Partial Public Class Travaux
                           Assert.Equal(Format(49.9D, "C"), totaux.montantRetour.Text)
                           Assert.Equal(Format(147.7D, "C"), totaux.montant.Text)
                       End Sub)
-        Programme.Ouvre(Sub() totaux.btndetail.PerformClick())
-        Dim detail = Programme.Attend(Of DetailCaisse)()
+        Dim detail = Programme.Ouvre(Of DetailCaisse)(Sub() totaux.btndetail.PerformClick())
         Programme.Sur(Sub() Assert.Equal(7, detail.Ventescompletes.Rows.Count))
         ' The ticket preview.
-        Programme.Ouvre(Sub() detail.BtnImprimer.PerformClick())
-        Dim ticket = Programme.Attend(Of impression_ticket)()
+        Dim ticket = Programme.Ouvre(Of impression_ticket)(Sub() detail.BtnImprimer.PerformClick())
         Programme.Sur(Sub()
                           Dim texte = ticket.visu_ticket.Controls(0).Text
                           Assert.Contains("001", texte)
@@ -224,11 +219,9 @@ Partial Public Class Travaux
     Public Sub T19_J7_FermerLaCaisse()
         Dim caisse = globals.Caisse
         Programme.Reponses.Enqueue("Yes")
-        Programme.Ouvre(Sub() Ecran().btncloture.PerformClick())
-        Dim totaux = Programme.Attend(Of VisuCaisseGlobal)()
+        Dim totaux = Programme.Ouvre(Of VisuCaisseGlobal)(Sub() Ecran().btncloture.PerformClick())
         Assert.Equal(utilitaires.lit_libelle(50019), Programme.Messages.Last())
-        Programme.Ouvre(Sub() totaux.btnCloture.PerformClick())
-        Dim ticket = Programme.Attend(Of impression_ticket)()
+        Dim ticket = Programme.Ouvre(Of impression_ticket)(Sub() totaux.btnCloture.PerformClick())
         Programme.Ferme(Sub() ticket.Close())
         Programme.AttendQue(Function() Programme.Termine, 120)
         ' The day's ticket, the log sent, the session closed, every sale exported.

@@ -3,6 +3,17 @@ Imports WindowsApplication1
 ''' <summary>The exchanges with the head office (J8, J9) and the error journal (J10).</summary>
 Partial Public Class Travaux
 
+    ''' <summary>Runs a while the program's FTP host is an address where no server answers.</summary>
+    Private Shared Sub SansServeurFtp(a As Action)
+        Dim hote = globals.ftpHost
+        globals.ftpHost = "127.0.0.2"
+        Try
+            a()
+        Finally
+            globals.ftpHost = hote
+        End Try
+    End Sub
+
     Private Shared Sub Depose(ParamArray fichiers() As String)
         For Each fichier In fichiers
             File.Copy(Path.Combine("data", fichier), Path.Combine(FTP, "descente", fichier), True)
@@ -41,8 +52,7 @@ Partial Public Class Travaux
     <Fact>
     Public Sub T11_J10_LireEtEnvoyerLeJournal()
         Dim avant = Directory.GetFiles("/tmp/pointage/mail/new").Length
-        Programme.Ouvre(Sub() Ecran().feu.PerformClick())
-        Dim journal = Programme.Attend(Of erreur)()
+        Dim journal = Programme.Ouvre(Of erreur)(Sub() Ecran().feu.PerformClick())
         Dim niveau0 As Integer, niveau1 As Integer
         Programme.Sur(Sub()
                           Assert.Equal(utilitaires.lit_libelle(40500), journal.Text)
@@ -84,10 +94,8 @@ Partial Public Class Travaux
 
     <Fact>
     Public Sub T16_J6_LigneExporteeNonSupprimee()
-        Programme.Ouvre(Sub() Ecran().encours.PerformClick())
-        Dim totaux = Programme.Attend(Of VisuCaisseGlobal)()
-        Programme.Ouvre(Sub() totaux.btndetail.PerformClick())
-        Dim detail = Programme.Attend(Of DetailCaisse)()
+        Dim totaux = Programme.Ouvre(Of VisuCaisseGlobal)(Sub() Ecran().encours.PerformClick())
+        Dim detail = Programme.Ouvre(Of DetailCaisse)(Sub() totaux.btndetail.PerformClick())
         Dim lignes = Programme.Sur(Function() detail.Ventescompletes.Rows.Count)
         Programme.Fait(Sub()
                            detail.Ventescompletes.CurrentCell = detail.Ventescompletes.Rows(0).Cells(1)
@@ -107,26 +115,14 @@ Partial Public Class Travaux
         ' or the server does not answer.
         Assert.True(utilitaires.testftp(True))
         Assert.False(File.Exists(globals.ftpLocalTestFile))
-        Dim hote = globals.ftpHost
-        globals.ftpHost = "127.0.0.2"
-        Try
-            Assert.False(utilitaires.testftp(True))
-        Finally
-            globals.ftpHost = hote
-        End Try
+        SansServeurFtp(Sub() Assert.False(utilitaires.testftp(True)))
     End Sub
 
     <Fact>
     Public Sub T17b_FtpEnPanne()
         ' The FTP server does not answer: red light, and the sales stay to be exported.
         Scanne("3000000000011")
-        Dim hote = globals.ftpHost
-        globals.ftpHost = "127.0.0.2"
-        Try
-            Programme.Fait(Sub() Ecran().remontes.PerformClick())
-        Finally
-            globals.ftpHost = hote
-        End Try
+        SansServeurFtp(Sub() Programme.Fait(Sub() Ecran().remontes.PerformClick()))
         Programme.Sur(Sub() Assert.Equal(globals.feu.ROUGE, Ecran().feu.Tag))
         Assert.Equal(1, CInt(Valeur("SELECT COUNT(*) FROM ventes WHERE export = 0")))
         Assert.Empty(Directory.GetFiles(utilitaires.getvaleur("ftpRetourLocal"), "001_VENTES_*"))

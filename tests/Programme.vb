@@ -73,10 +73,11 @@ Public Class Programme
 
     Private Shared ReadOnly Ouvertures As New Stack(Of ManualResetEvent)
 
-    ''' <summary>Starts a, which opens a modal form, and returns at once.</summary>
-    Public Shared Sub Ouvre(a As Action)
+    ''' <summary>Starts a, which opens a modal form of type F, and returns that form once it shows.</summary>
+    Public Shared Function Ouvre(Of F As Form)(a As Action) As F
         Ouvertures.Push(Lance(a))
-    End Sub
+        Return Attend(Of F)()
+    End Function
 
     ''' <summary>
     ''' Runs a, which closes the last modal form opened by Ouvre, and waits until the action that

@@ -22,8 +22,7 @@ Partial Public Class Travaux
     ''' <summary>Validates the document; the sheet opens and is closed, and so is the screen.</summary>
     Private Shared Function Valide(f As retourProduits) As String
         Dim id = Programme.Sur(Function() f.TxtIdRetour.Text)
-        Programme.Ouvre(Sub() f.btnValider.PerformClick())
-        Dim feuille = Programme.Attend(Of impression_retour)()
+        Dim feuille = Programme.Ouvre(Of impression_retour)(Sub() f.btnValider.PerformClick())
         Programme.Ferme(Sub() feuille.Close())
         Assert.Null(Programme.Ouverte(Of retourProduits)())
         Return id
@@ -59,8 +58,7 @@ Partial Public Class Travaux
                           Assert.Equal("3", f.txttotal.Text)
                       End Sub)
         ' Count three more of the zone 2 line.
-        Programme.Ouvre(Sub() f.GridListeProduit.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.GridListeProduit, {New DataGridViewCellEventArgs(1, 2)}))
-        Dim quantite = Programme.Attend(Of Inventaire_Retour_Ligne_Menu)()
+        Dim quantite = Programme.Ouvre(Of Inventaire_Retour_Ligne_Menu)(Sub() f.GridListeProduit.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.GridListeProduit, {New DataGridViewCellEventArgs(1, 2)}))
         Programme.Ferme(Sub()
                             quantite.txtadd.Text = "3"
                             quantite.btnValider.PerformClick()
@@ -80,8 +78,7 @@ Partial Public Class Travaux
         Assert.Equal(2, Lignes(id))
         Assert.Equal(4, CInt(Valeur("SELECT quantite FROM retour_inventaire_ligne WHERE id = @p0 AND codebarre = @p1", id, "3000000000059")))
         ' The sheet of the zone shown, not yet validated.
-        Programme.Ouvre(Sub() f.btnPrint.PerformClick())
-        Dim feuille = Programme.Attend(Of impression_retour)()
+        Dim feuille = Programme.Ouvre(Of impression_retour)(Sub() f.btnPrint.PerformClick())
         Programme.Sur(Sub()
                           Dim texte = feuille.CrystalReportViewer1.Controls(0).Text
                           Assert.Contains("en cours", texte)
@@ -155,13 +152,7 @@ Partial Public Class Travaux
         Programme.Fait(Sub() f.btnCreer.PerformClick())
         ScanneRetour(f, "3000000000066")
         ' The FTP server does not answer: the file is kept to be sent by the next upload (T15).
-        Dim hote = globals.ftpHost
-        globals.ftpHost = "127.0.0.2"
-        Try
-            RetourNonEnvoye = Valide(f)
-        Finally
-            globals.ftpHost = hote
-        End Try
+        SansServeurFtp(Sub() RetourNonEnvoye = Valide(f))
         Assert.Equal(utilitaires.code("RETDEF", "001"), RetourNonEnvoye)
         Assert.True(File.Exists(Path.Combine(utilitaires.getvaleur("ftpRetourLocal"), RetourNonEnvoye & "_SEND.rdf")))
         Assert.Equal(1, Lignes(RetourNonEnvoye))
