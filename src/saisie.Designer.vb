@@ -99,6 +99,7 @@ Partial Class saisie
         '
         Me.StatusStrip1.Font = New System.Drawing.Font("Arial", 8.0!)
         Me.StatusStrip1.ImageScalingSize = New System.Drawing.Size(20, 20)
+        Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.information, Me.avancement, Me.feu})
         Me.StatusStrip1.Location = New System.Drawing.Point(0, 493)
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.StatusStrip1.Padding = New System.Windows.Forms.Padding(1, 0, 19, 0)

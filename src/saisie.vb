@@ -704,7 +704,8 @@ afficheprix:
                         ' cabfixe is used because cab is emptied once a scan is recorded, while
                         ' cabfixe still shows the code of the last product found.
                         ' As in cab_LostFocus, a dot becomes the comma of the French culture the
-                        ' conversion follows, so "12.50" and "12,50" both give 12.5.
+                        ' conversion follows; but CSng above already refuses "12.50" under that
+                        ' culture, so only a price typed with a comma ("12,50" gives 12.5) gets here.
                         ventesadapter.Insert(cabfixe.Text, Now, signe, 0, globals.caisse, CType(inputprix.Replace(".", ","), Decimal))
                         indexvente.Text = ventesadapter.Indexvente
                         prix.Text = inputprix

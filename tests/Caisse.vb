@@ -64,6 +64,9 @@ Partial Public Class Travaux
                           Assert.NotNull(f.btncloture.Image)
                           Assert.Equal(globals.feu.VERT, f.feu.Tag)
                           Assert.NotNull(f.feu.Image)
+                          ' The light stands in the status strip, as the screen shows it.
+                          Assert.Same(f.StatusStrip1, f.feu.Owner)
+                          Assert.True(f.feu.Visible)
                           Assert.True(f.cab.Enabled)
                       End Sub)
     End Sub
