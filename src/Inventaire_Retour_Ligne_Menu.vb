@@ -29,11 +29,17 @@ Public Class Inventaire_Retour_Ligne_Menu
 
     Private Sub btnValider_Click(sender As Object, e As EventArgs) Handles btnValider.Click
         ' Both totals move by the difference while the cell still holds the old value: old 5,
-        ' count 5, added 2 gives 7, so each total rises by 2.
-        retourProduits.txtQuantite.Text = retourProduits.txtQuantite.Text - retourProduits.GridListeProduit.Rows(Me.Tag).Cells(5).Value + (CInt(txtqte.Text) + CInt(txtadd.Text))
-        retourProduits.txttotal.Text = retourProduits.txttotal.Text - retourProduits.GridListeProduit.Rows(Me.Tag).Cells(5).Value + (CInt(txtqte.Text) + CInt(txtadd.Text))
-        retourProduits.GridListeProduit.Rows(Me.Tag).Cells(5).Value = CInt(txtqte.Text) + CInt(txtadd.Text)
-        Me.Close()
+        ' count 5, added 2 gives 7, so each total rises by 2. A box that holds no whole number
+        ' throws on the first line, before anything changes; as for a refused inventory name, the
+        ' dialog stays open with the focus back in the box.
+        Try
+            retourProduits.txtQuantite.Text = retourProduits.txtQuantite.Text - retourProduits.GridListeProduit.Rows(Me.Tag).Cells(5).Value + (CInt(txtqte.Text) + CInt(txtadd.Text))
+            retourProduits.txttotal.Text = retourProduits.txttotal.Text - retourProduits.GridListeProduit.Rows(Me.Tag).Cells(5).Value + (CInt(txtqte.Text) + CInt(txtadd.Text))
+            retourProduits.GridListeProduit.Rows(Me.Tag).Cells(5).Value = CInt(txtqte.Text) + CInt(txtadd.Text)
+            Me.Close()
+        Catch ex As InvalidCastException
+            txtadd.Focus()
+        End Try
 
     End Sub
 

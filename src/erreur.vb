@@ -45,7 +45,7 @@ Public Class erreur
         prefixFichierErreur = utilitaires.getvaleur("prefixFichierErreur")
         extensionFichierErreur = utilitaires.getvaleur("extensionFichierErreur")
         ' preparation du fichier 
-        Dim nomficErreur As String = prefixFichierErreur & Format(Now, "yyyyMMdd_hhmmss") & extensionFichierErreur
+        Dim nomficErreur As String = prefixFichierErreur & Format(Now, "yyyyMMdd_HHmmss") & extensionFichierErreur
         ' False overwrites any file with the same name.
         reponse = My.Computer.FileSystem.OpenTextFileWriter(nomficErreur, False)
         ''recuperation des erreurs < a une semaine 
@@ -68,6 +68,7 @@ Public Class erreur
         ' An empty body rather than none: Mono's SmtpClient cannot send attachments without one.
         mail = New Net.Mail.MailMessage(MailFrom, MailTo) With {.Body = ""}
         mail.Attachments.Add(pieceJointe)
+        If MailCC <> "" Then mail.CC.Add(MailCC)
         SmtpMail.Host = SMTPSERveur
         Try
             SmtpMail.Send(mail)
@@ -75,6 +76,9 @@ Public Class erreur
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
+        ' Disposing the message releases the attachment, which keeps the file open.
+        mail.Dispose()
+        SmtpMail.Dispose()
     End Sub
 
     ''' <summary>

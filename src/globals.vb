@@ -55,7 +55,7 @@ Partial Module globals
         UN = 1
         DEUX = 2
         TROIX = 3
-        QUATRE = 5
+        QUATRE = 4
         SIX = 6
         SEPT = 7
         HUIT = 8

@@ -321,13 +321,13 @@ Public Class saisie
         End If
 
         ' The standard price uses std_evenement and no shop: first reference and barcode, then
-        ' reference alone.
+        ' reference alone. Either way a promotional price found above is kept.
         r_prix = PointageDataSet.prix_vente.FindBycode_tarifcode_evenement_promoreference_produitcabcode_magasin(std_tarif, std_evenement, Reference.Text, cabfixe.Text, "")
 
         If Not r_prix Is Nothing Then
 
             prix.Text = r_prix.prix_vente
-            currentprix = prix.Text
+            If currentprix = "0" Or currentprix Is Nothing Then currentprix = prix.Text
             GoTo afficheprix
         ElseIf r_prix Is Nothing Then
             ' sans magasin
@@ -350,6 +350,7 @@ afficheprix:
         ' Only the label holding the price in force is enabled.
         If (Prixsolde.Visible) Then
             Prixsolde.Enabled = True
+            prix.Enabled = False
         Else
             prix.Enabled = True
         End If

@@ -592,10 +592,12 @@ Module utilitaires
                 liste = ftpClient.GetList
             Catch ex As FtpException
                 ErrBB(CodeMessage.getlistNOK, ApplicationAction.MAJIMPORT, ftpAction.GETLIST, ftpDownload, "", "", ex, False, NiveauLOG.ZERO)
+                ftpClient.Disconnect()
                 Return False
             End Try
             If liste.Count = 0 Then
                 ErrBB(CodeMessage.fichiervideOK, ApplicationAction.MAJIMPORT, ftpAction.GETLIST, "", "", "", Nothing, False, NiveauLOG.UN)
+                ftpClient.Disconnect()
             Else
                 liste.Sort()
                 ' Removing the handler before adding it keeps a single subscription.
@@ -829,7 +831,7 @@ Module utilitaires
                     End Try
                 Else
                     Try
-                        Select Case typelignecurrent
+                        Select Case typelignecurrent.ToUpper
                             Case "DM"
                                 table = "dimension"
                                 numerorayon = ""
@@ -958,7 +960,7 @@ Module utilitaires
         End If
         'formation des noms de fichier
 
-        nomfichier = getvaleur("magasin") + "_" + getvaleur("prefixfichierventes") + "_" + Format(Now, "yyyyMMddhhmmss") + getvaleur("extensionfichierMag")
+        nomfichier = getvaleur("magasin") + "_" + getvaleur("prefixfichierventes") + "_" + Format(Now, "yyyyMMddHHmmss") + getvaleur("extensionfichierMag")
         cheminCompletFichierLocal = getvaleur("ftpRetourLocal") + "\" + nomfichier
 
         saisie.information.Text = "Création du fichier loval " + cheminCompletFichierLocal
@@ -1034,6 +1036,7 @@ Module utilitaires
 
                 End Try
                 ErrBB(CodeMessage.uploadNOK, ApplicationAction.MAJEXPORT, ftpAction.PUTFILE, cheminCompletFichierLocal, cheminCompletFichierDistant, "", ex, False, NiveauLOG.ZERO)
+                ftpClient.Disconnect()
                 Return False
             End Try
             saisie.information.Text = "fichier des ventes transféré avec succès"
@@ -1561,6 +1564,7 @@ Module utilitaires
             dahead.Valide(f.TxtIdRetour.Text)
         Catch ex As Exception
             MsgBox("err : " + ex.Message)
+            Return False
         End Try
 
         Return True
@@ -1805,6 +1809,7 @@ Module utilitaires
         Catch ex As Exception
             retmes = ex.Message
             ErrBB(CodeMessage.connectionNOK, ApplicationAction.MAJEXPORT, ftpAction.LOGIN, "", "", "identification", ex, False, NiveauLOG.ZERO)
+            ftpClient.Disconnect()
             Return False
         End Try
 
@@ -1815,6 +1820,7 @@ Module utilitaires
         Catch ex As Exception
             retmes = ex.Message
             ErrBB(CodeMessage.uploadNOK, ApplicationAction.MAJEXPORT, ftpAction.PUTFILE, outlocalfileFullPath, outFtpFullPath, "", ex, False, NiveauLOG.ZERO)
+            ftpClient.Disconnect()
             Return False
         End Try
         Try
@@ -1823,6 +1829,7 @@ Module utilitaires
             My.Computer.FileSystem.MoveFile(outlocalfileFullPath, outlocalfileFullPath + ".SAVE", True)
         Catch ex As Exception
             retmes = ex.Message
+            ftpClient.Disconnect()
             Return False
         End Try
         ftpClient.Disconnect()
@@ -1873,6 +1880,8 @@ Module utilitaires
         Catch e As Exception
             Console.WriteLine(e.Message())
         End Try
+        ' Disposing the message releases the attachments, which keep their files open.
+        MyMessage.Dispose()
     End Sub
 
 End Module

@@ -28,8 +28,10 @@ Module utilitaires_SQL
             Return NO_DATA
         End If
         conditions = ""
+        ' Each condition is a field, a value and an operator; the value goes in as a parameter.
         For i = 0 To bas Step 3
-            conditions = " (" + conditions + liste(i) + liste(i + 2) + liste(i + 1) + ") AND "
+            conditions = " (" + conditions + liste(i) + liste(i + 2) + "@p" & i & ") AND "
+            command.Parameters.AddWithValue("@p" & i, liste(i + 1))
         Next
         conditions = " WHERE " + conditions.Remove(conditions.Length - " AND ".Length)
         sql = "SELECT " & NomChamp & " FROM " & NomTable & conditions

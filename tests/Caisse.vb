@@ -47,7 +47,7 @@ Partial Public Class Travaux
         Assert.Equal(7, CInt(Valeur("SELECT COUNT(*) FROM produits")))
         Assert.Equal(5, CInt(Valeur("SELECT COUNT(*) FROM dimension")))
         ' PV lines of another tariff and <ACTUEL> lines are left out; the TF event PB too.
-        Assert.Equal(7, CInt(Valeur("SELECT COUNT(*) FROM prix_vente")))
+        Assert.Equal(8, CInt(Valeur("SELECT COUNT(*) FROM prix_vente")))
         Assert.Equal(2, CInt(Valeur("SELECT COUNT(*) FROM promotions")))
         Assert.Equal(1, CInt(Valeur("SELECT COUNT(*) FROM promotions_exceptions WHERE code_evenement = @p0 AND stock = @p1", "EXCEP", "001")))
         Assert.Empty(Directory.GetFiles(Path.Combine(FTP, "descente")))
@@ -89,7 +89,7 @@ Partial Public Class Travaux
 
     <Fact>
     Public Sub T03_J2_PrixPromotionnels()
-        ' A promotion of the day beats the standard price.
+        ' A promotion of the day beats the standard price, even one given for this barcode.
         Scanne("3000000000035")
         Assert.Equal(19.9D, CDec(DerniereVente("PV_TTC")))
         Programme.Sur(Sub() Assert.Equal("Soldes hiver", Ecran().libellepromo.Text))
@@ -97,6 +97,16 @@ Partial Public Class Travaux
         Scanne("3000000000059")
         Assert.Equal(59.9D, CDec(DerniereVente("PV_TTC")))
         Programme.Sur(Sub() Assert.Equal("Promo Exceptionnelle", Ecran().libellepromo.Text))
+    End Sub
+
+    <Fact>
+    Public Sub T03b_RequetesAvecValeursEnParametres()
+        ' The values of sqlExist's conditions and of the prices' FillBy query are parameters.
+        Dim nombre As String = Nothing
+        Assert.Equal("", utilitaires_SQL.sqlExist("produits", "cab", nombre, "reference", "JUPE01", "="))
+        Assert.Equal("1", nombre)
+        Dim prix = New pointageDataSetTableAdapters.prix_venteTableAdapter().GetDataBy("EXCEP", "001")
+        Assert.Equal("59.90", prix.Single().prix_vente)
     End Sub
 
     <Fact>

@@ -23,14 +23,15 @@ Partial Public Class Travaux
     <Fact>
     Public Sub T09_J8_DescendreLesDonnees()
         ' A known barcode gets its new description, a new one is added; a new standard price
-        ' replaces the earlier one of the same reference, tariff, event and store.
-        Depose("FA_002.txt", "PV_002.txt")
+        ' replaces the earlier one of the same reference, tariff, event and store. The file's
+        ' prefix is read without case.
+        Depose("fa_002.txt", "PV_002.txt")
         Programme.Fait(Sub() Ecran().Descente.PerformClick())
         Assert.Equal("45.00", CStr(Valeur("SELECT prix_vente FROM prix_vente WHERE reference_produit = @p0 AND code_evenement_promo = @p1", "ROBE01", "STD")))
-        Assert.Equal(7, CInt(Valeur("SELECT COUNT(*) FROM prix_vente")))
+        Assert.Equal(8, CInt(Valeur("SELECT COUNT(*) FROM prix_vente")))
         Assert.Equal("Jupe plissee", CStr(Valeur("SELECT description FROM produits WHERE cab = @p0", "3000000000035")))
         Assert.Equal("SAC01", CStr(Valeur("SELECT reference FROM produits WHERE cab = @p0", "3000000000073")))
-        Assert.True(File.Exists(Path.Combine(FTP, "descente_back", "FA_002.txt")))
+        Assert.True(File.Exists(Path.Combine(FTP, "descente_back", "fa_002.txt")))
         Programme.Sur(Sub() Assert.Equal(globals.feu.VERT, Ecran().feu.Tag))
     End Sub
 
@@ -69,6 +70,7 @@ Partial Public Class Travaux
         Assert.Equal(avant + 1, mails.Length)
         Dim mail = File.ReadAllText(mails.OrderBy(Function(m) File.GetLastWriteTime(m)).Last())
         Assert.Contains("To: " & utilitaires.getvaleur("MailToErreur"), mail)
+        Assert.Contains("Cc: " & utilitaires.getvaleur("mailccErreur"), mail)
         Assert.Contains("attachment", mail)
         Assert.Contains("journal_", mail)
         Programme.Ferme(Sub() journal.Close())

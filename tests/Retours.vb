@@ -57,8 +57,15 @@ Partial Public Class Travaux
                           Assert.Equal("1", f.txtQuantite.Text)
                           Assert.Equal("3", f.txttotal.Text)
                       End Sub)
-        ' Count three more of the zone 2 line.
+        ' Count three more of the zone 2 line; a quantity that is no number is refused first.
         Dim quantite = Programme.Ouvre(Of Inventaire_Retour_Ligne_Menu)(Sub() f.GridListeProduit.GetType().GetMethod("OnCellDoubleClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(f.GridListeProduit, {New DataGridViewCellEventArgs(1, 2)}))
+        Dim messages = Programme.Messages.Count
+        Programme.Fait(Sub()
+                           quantite.txtadd.Text = "trois"
+                           quantite.btnValider.PerformClick()
+                           Assert.True(quantite.Visible)
+                       End Sub)
+        Assert.Equal(messages, Programme.Messages.Count)
         Programme.Ferme(Sub()
                             quantite.txtadd.Text = "3"
                             quantite.btnValider.PerformClick()

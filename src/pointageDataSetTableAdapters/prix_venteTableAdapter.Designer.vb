@@ -212,9 +212,11 @@ Namespace pointageDataSetTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT     code_tarif, code_evenement_promo, reference_produit, code_sku, cab"& _ 
                 ", code_magasin, prix_vente, datecreation, datemodification"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         pri"& _ 
-                "x_vente"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (code_evenement_promo = '?codeevenementpromo') AND (cod"& _ 
-                "e_magasin = '?codemagasin')"
+                "x_vente"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"WHERE     (code_evenement_promo = @codeevenementpromo) AND (cod"& _ 
+                "e_magasin = @codemagasin)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@codeevenementpromo", Global.System.Data.SqlDbType.VarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "code_evenement_promo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@codemagasin", Global.System.Data.SqlDbType.VarChar, 50, Global.System.Data.ParameterDirection.Input, 0, 0, "code_magasin", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT     code_tarif, code_evenement_promo, reference_produit, code_sku, cab"& _ 
@@ -263,8 +265,18 @@ Namespace pointageDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
-        Public Overloads Overridable Function FillBy(ByVal dataTable As pointageDataSet.prix_venteDataTable) As Integer
+        Public Overloads Overridable Function FillBy(ByVal dataTable As pointageDataSet.prix_venteDataTable, ByVal codeevenementpromo As String, ByVal codemagasin As String) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (codeevenementpromo Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("codeevenementpromo")
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(codeevenementpromo,String)
+            End If
+            If (codemagasin Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("codemagasin")
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(codemagasin,String)
+            End If
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
@@ -276,8 +288,18 @@ Namespace pointageDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataBy() As pointageDataSet.prix_venteDataTable
+        Public Overloads Overridable Function GetDataBy(ByVal codeevenementpromo As String, ByVal codemagasin As String) As pointageDataSet.prix_venteDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(1)
+            If (codeevenementpromo Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("codeevenementpromo")
+            Else
+                Me.Adapter.SelectCommand.Parameters(0).Value = CType(codeevenementpromo,String)
+            End If
+            If (codemagasin Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("codemagasin")
+            Else
+                Me.Adapter.SelectCommand.Parameters(1).Value = CType(codemagasin,String)
+            End If
             Dim dataTable As pointageDataSet.prix_venteDataTable = New pointageDataSet.prix_venteDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
