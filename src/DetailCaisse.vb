@@ -1,5 +1,5 @@
 Public Class DetailCaisse
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DetailCaisse_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         utilitaires.initVisuCaisseDetail(Me)
         utilitaires.initDataCaisseDetail(Me)
     End Sub

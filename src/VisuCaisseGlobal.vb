@@ -8,7 +8,7 @@ Imports CrystalDecisions.Shared
 Public Class VisuCaisseGlobal
     Dim _tag As String
 
-    Private Sub en_cours_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub VisuCaisseGlobal_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Tag is read once, at load, so changing it after the form has loaded does not change how
         ' the close button behaves.
@@ -40,11 +40,11 @@ Public Class VisuCaisseGlobal
     End Sub
 
 
-    Private Sub Total_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles articlesVendus.TextChanged
+    Private Sub articlesVendus_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles articlesVendus.TextChanged
 
     End Sub
 
-    Private Sub montant_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles montantvendus.TextChanged
+    Private Sub montantvendus_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles montantvendus.TextChanged
 
     End Sub
 

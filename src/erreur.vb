@@ -7,7 +7,7 @@ Public Class erreur
 
     End Sub
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub erreur_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Each of these assignments already raises SelectedIndexChanged, which runs a Fill.
         Me.cmbLevel.SelectedItem = "0"
         Me.cmbperiode.SelectedItem = "journée en cours"
@@ -17,7 +17,7 @@ Public Class erreur
         utilitaires.initLibelleErreur(Me)
     End Sub
 
-    Private Sub btnTout_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitter.Click
+    Private Sub btnQuitter_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnQuitter.Click
         Me.Close()
     End Sub
 

@@ -8,7 +8,7 @@ Public Class saisie
     Private Sub saisie_FormClosed(sender As Object, e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
 
     End Sub
-    Private Sub saisie_FormClosing1(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub saisie_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' While the register is open, closing needs confirmation; answering No keeps the form
         ' open.
         If (CaisseOuverte) Then
@@ -22,7 +22,7 @@ Public Class saisie
     End Sub
 
 
-    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub saisie_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         ' initialise la librairie de WS
@@ -451,11 +451,11 @@ afficheprix:
 
     End Sub
 
-    Private Sub reference_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles description.Click
+    Private Sub description_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles description.Click
 
     End Sub
 
-    Private Sub description_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles taille.Click
+    Private Sub taille_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles taille.Click
 
     End Sub
 
@@ -562,7 +562,7 @@ afficheprix:
 
     End Sub
 
-    Private Sub prix_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prix.Click, prix.Click
+    Private Sub prix_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles prix.Click
 
     End Sub
 
@@ -570,7 +570,7 @@ afficheprix:
 
     End Sub
 
-    Private Sub Reference_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reference.Click
+    Private Sub Reference_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Reference.Click
 
     End Sub
 
