@@ -28,17 +28,17 @@ Public Class erreur
     Private Sub btnMail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnMail.Click
         Dim mail As Net.Mail.MailMessage
         Dim SmtpMail As New Net.Mail.SmtpClient
-        Dim SMTPSERveur As String
+        Dim SMTPServeur As String
         Dim MailFrom As String
         Dim MailTo As String
         Dim MailCC As String
         Dim fichierMessage() As String = Nothing
-        Dim reponse As System.IO.StreamWriter
+        Dim sortie As System.IO.StreamWriter
         Dim prefixFichierErreur As String
         Dim extensionFichierErreur As String
         Dim pieceJointe As Net.Mail.Attachment
         'recuperation des informations 
-        SMTPSERveur = utilitaires.getvaleur("SMTP")
+        SMTPServeur = utilitaires.getvaleur("SMTP")
         MailFrom = utilitaires.getvaleur("mailfrom")
         MailTo = utilitaires.getvaleur("MailToErreur")
         MailCC = utilitaires.getvaleur("mailccErreur")
@@ -47,7 +47,7 @@ Public Class erreur
         ' preparation du fichier 
         Dim nomficErreur As String = prefixFichierErreur & Format(Now, "yyyyMMdd_HHmmss") & extensionFichierErreur
         ' False overwrites any file with the same name.
-        reponse = My.Computer.FileSystem.OpenTextFileWriter(nomficErreur, False)
+        sortie = My.Computer.FileSystem.OpenTextFileWriter(nomficErreur, False)
         ''recuperation des erreurs < a une semaine 
         For i = 0 To journalErreur.RowCount() - 1
             ' The loop stops at the first row older than seven days, so only rows placed before it
@@ -60,16 +60,16 @@ Public Class erreur
                 ReDim Preserve fichierMessage(j)
                 fichierMessage(j) = (journalErreur.Rows(i)).Cells(j).Value
             Next
-            reponse.WriteLine(Join(fichierMessage))
+            sortie.WriteLine(Join(fichierMessage))
         Next
-        reponse.Close()
+        sortie.Close()
         pieceJointe = New Net.Mail.Attachment(nomficErreur)
         ' construction du mail    
         ' An empty body rather than none: Mono's SmtpClient cannot send attachments without one.
         mail = New Net.Mail.MailMessage(MailFrom, MailTo) With {.Body = ""}
         mail.Attachments.Add(pieceJointe)
         If MailCC <> "" Then mail.CC.Add(MailCC)
-        SmtpMail.Host = SMTPSERveur
+        SmtpMail.Host = SMTPServeur
         Try
             SmtpMail.Send(mail)
 

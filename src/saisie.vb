@@ -223,10 +223,10 @@ Public Class saisie
             'on doit chercher dans la table des exceptions
             If r_prix Is Nothing Then
 
-                Dim ttprix_ventetadapter As New WindowsApplication1.pointageDataSetTableAdapters.prix_venteTableAdapter
-                Dim ttprix_venteDt As New pointageDataSet.prix_venteDataTable
-                ttprix_ventetadapter.FillBy_exception(ttprix_venteDt, std_tarif, evt_en_cours, Reference.Text)
-                If ttprix_venteDt.Rows.Count > 0 Then r_prix = ttprix_venteDt.Rows(0)
+                Dim exceptionprixadapter As New WindowsApplication1.pointageDataSetTableAdapters.prix_venteTableAdapter
+                Dim exceptionprixdt As New pointageDataSet.prix_venteDataTable
+                exceptionprixadapter.FillBy_exception(exceptionprixdt, std_tarif, evt_en_cours, Reference.Text)
+                If exceptionprixdt.Rows.Count > 0 Then r_prix = exceptionprixdt.Rows(0)
                 If Not r_prix Is Nothing Then
                     Prixsolde.Text = r_prix.prix_vente
                     currentprix = Prixsolde.Text
@@ -661,7 +661,7 @@ afficheprix:
 
 
         Dim inputprix As String
-        Dim vce As Decimal
+        Dim nouveauprix As Decimal
         Dim ventesadapter As New WindowsApplication1.pointageDataSetTableAdapters.ventesTableAdapter
         Dim signe As Integer
 
@@ -673,9 +673,9 @@ afficheprix:
             Try
                 ' The conversion serves as a check: text that is not a number throws and is
                 ' reported by the Catch. A zero price is ignored without a message.
-                vce = CSng(inputprix)
+                nouveauprix = CSng(inputprix)
 
-                If vce <> 0 Then
+                If nouveauprix <> 0 Then
 
                     'on passe par la vente 
                     'on look si c'est un retour ou pas 

@@ -564,9 +564,9 @@ Module utilitaires
         Dim numero As Integer = 0
         Dim codegroupe As String = ""
         Dim libellegroupe As String = ""
-        Dim numerorayon As String = ""
+        Dim cleligne As String = ""
         Dim NbEnreg As Integer
-        Dim column As Integer = 0
+        Dim numeroligne As Integer = 0
         Dim code_tarif As String = Nothing
         Dim code_evenement_promo As String = Nothing
         Dim code_sku As String = Nothing
@@ -683,10 +683,10 @@ Module utilitaires
             End Select
             afficheAvancement(NbEnreg, 0)
             Dim sr As StreamReader = New StreamReader(localfile, System.Text.Encoding.Default)
-            column = 0
+            numeroligne = 0
             Do While Not sr.EndOfStream
-                column += 1
-                afficheAvancement(0, column)
+                numeroligne += 1
+                afficheAvancement(0, numeroligne)
 
                 Try
                     ligne = Split(sr.ReadLine, vbTab)
@@ -721,8 +721,8 @@ Module utilitaires
 
                             End Select
                             table = "produits"
-                            numerorayon = cab
-                            ' numerorayon carries the line's key into the journal's free-text
+                            cleligne = cab
+                            ' cleligne carries the line's key into the journal's free-text
                             ' field if a later step fails.
                             row = dt.FindBycab(cab)
                         Case "DM"
@@ -733,7 +733,7 @@ Module utilitaires
                             ' Dimension key for the journal, for example numero 12 with group "A1"
                             ' gives "12/A1". numero is Integer, so a non-numeric first field
                             ' throws and is fatal.
-                            numerorayon = numero.ToString + "/" + codegroupe
+                            cleligne = numero.ToString + "/" + codegroupe
                             row = dt_dim.FindBynumerocode(numero, codegroupe)
                         Case "PV"
                             code_tarif = ligne(0)
@@ -794,30 +794,30 @@ Module utilitaires
                     End Select
 
                 Catch ex As Exception
-                    ErrBB(CodeMessage.recherchebddNOK, ApplicationAction.TEST, ftpAction.RECHERCHEBDD, localfile, table, numerorayon, ex, True, NiveauLOG.ZERO)
+                    ErrBB(CodeMessage.recherchebddNOK, ApplicationAction.TEST, ftpAction.RECHERCHEBDD, localfile, table, cleligne, ex, True, NiveauLOG.ZERO)
                 End Try
                 If row Is Nothing Then
                     Try
                         Select Case typelignecurrent.ToUpper
                             Case "DM"
                                 table = "dimension"
-                                numerorayon = ""
+                                cleligne = ""
                                 dt_dim.AdddimensionRow(numero, codegroupe, libellegroupe, datecreation, datemiseajour)
                             Case "FA"
                                 table = "produits"
-                                numerorayon = ""
+                                cleligne = ""
                                 dt.AddproduitsRow(reference_produit, description, cab, couleur, taille, datecreation, datemiseajour)
                             Case "TF"
                                 If ligne(2) = "EVE" And ligne(1) = "TPVEU" And ligne(3) <> "PB" Then
                                     table = "promotions"
-                                    numerorayon = ""
+                                    cleligne = ""
                                     dt_promo.AddpromotionsRow(code_tarif, code_evenement_promo, zone, dateFMAJ, vdatedebut, vdatefin)
                                 Else
                                     ' Exceptions are added only once an event has been seen.
                                     If code_eve <> "" Then
                                         If ligne(2) = "EME" Then
                                             table = "promotions_exceptions"
-                                            numerorayon = ""
+                                            cleligne = ""
                                             dt_promoexc.Addpromotions_exceptionsRow(code_tarif, code_eve, code_magasin, vdatedebut, vdatefin)
 
                                         End If
@@ -827,14 +827,14 @@ Module utilitaires
 
                         End Select
                     Catch ex As Exception
-                        ErrBB(CodeMessage.addrecNOK, ApplicationAction.TEST, ftpAction.ADDRECBDD, localfile, table, numerorayon, ex, True, NiveauLOG.ZERO)
+                        ErrBB(CodeMessage.addrecNOK, ApplicationAction.TEST, ftpAction.ADDRECBDD, localfile, table, cleligne, ex, True, NiveauLOG.ZERO)
                     End Try
                 Else
                     Try
                         Select Case typelignecurrent.ToUpper
                             Case "DM"
                                 table = "dimension"
-                                numerorayon = ""
+                                cleligne = ""
                                 ' Columns are addressed by position, so these indexes follow the
                                 ' column order of the typed table. Reordering columns changes
                                 ' which field receives the value.
@@ -844,7 +844,7 @@ Module utilitaires
                                 row.EndEdit()
                             Case "FA"
                                 table = "produits"
-                                numerorayon = ""
+                                cleligne = ""
                                 row.BeginEdit()
                                 row(2) = description
                                 row(7) = datecreation
@@ -852,7 +852,7 @@ Module utilitaires
                             Case "TF"
                                 If ligne(2) = "EVE" And ligne(1) = "TPVEU" And ligne(3) <> "PB" Then
                                     table = "promotions"
-                                    numerorayon = ""
+                                    cleligne = ""
                                     row.BeginEdit()
                                     row.Item("date_debut_evenement") = vdatedebut
                                     row.Item("date_fin_evenement") = vdatefin
@@ -860,7 +860,7 @@ Module utilitaires
                                 Else
                                     If ligne(2) = "EME" Then
                                         table = "promotions_exceptions"
-                                        numerorayon = ""
+                                        cleligne = ""
                                         row.BeginEdit()
                                         row.Item("date_debut_evenement") = vdatedebut
                                         row.Item("date_fin_evenement") = vdatefin
@@ -872,7 +872,7 @@ Module utilitaires
 
                     Catch ex As Exception
                         initcab = False
-                        ErrBB(CodeMessage.majrecNOK, ApplicationAction.TEST, ftpAction.UPDATERECBDD, localfile, table, numerorayon, ex, True, NiveauLOG.ZERO)
+                        ErrBB(CodeMessage.majrecNOK, ApplicationAction.TEST, ftpAction.UPDATERECBDD, localfile, table, cleligne, ex, True, NiveauLOG.ZERO)
                     End Try
 
                 End If
@@ -1192,7 +1192,7 @@ Module utilitaires
         Return Nothing
     End Function
     Public Function initRetourProduits(ByVal f As retourProduits, ByVal nature As typeretour) As Boolean
-        Dim dthead As New pointageDataSetTableAdapters.retour_enteteTableAdapter
+        Dim dahead As New pointageDataSetTableAdapters.retour_enteteTableAdapter
         Dim dthead_table As New pointageDataSet.retour_enteteDataTable
         Dim dthead_row As pointageDataSet.retour_enteteRow = Nothing
         Dim daligne As New pointageDataSetTableAdapters.retourTableAdapter
@@ -1217,7 +1217,7 @@ Module utilitaires
                 Return False
 
         End Select
-        dthead.FillExisteRetour(dthead_table, 0, nature)
+        dahead.FillExisteRetour(dthead_table, 0, nature)
         nb = dthead_table.Rows.Count
         setControl(f, startcode, NatureControle.WIN)
         'btn
@@ -1287,9 +1287,9 @@ Module utilitaires
                 f.lblQuantite.Visible = True
                 f.lblQuantite.Text = lit_libelle(90017)
                 f.txtQuantite.ReadOnly = False
-                Dim paramDT As New parametresTableAdapter
+                Dim daparam As New parametresTableAdapter
                 ' The zone count can be edited only while an inventory is being created.
-                f.txtQuantite.Text = paramDT.getnbZone
+                f.txtQuantite.Text = daparam.getnbZone
             End If
             f.LblDate.Visible = False
             f.TxtDate.Visible = False
@@ -1326,10 +1326,10 @@ Module utilitaires
             f.GrpSaisie.Visible = True
             f.TxtCab.Focus()
             If nature = typeretour.INVENT Then
-                dthead_table = dthead.GetDataRetour(0, 0, f.TxtIdRetour.Text)
+                dthead_table = dahead.GetDataRetour(0, 0, f.TxtIdRetour.Text)
                 dthead_row = dthead_table.Rows(0)
-                Dim parameterdt As New parametresTableAdapter
-                f.selectZone.Maximum = parameterdt.getnbZone()
+                Dim daparam As New parametresTableAdapter
+                f.selectZone.Maximum = daparam.getnbZone()
                 f.selectZone.Minimum = 1
             End If
 
@@ -1379,7 +1379,7 @@ Module utilitaires
     End Function
 
     Public Function creeRetourProduits(ByVal nom As String, ByVal nature As typeretour) As Boolean
-        Dim dthead As New pointageDataSetTableAdapters.retour_enteteTableAdapter
+        Dim dahead As New pointageDataSetTableAdapters.retour_enteteTableAdapter
         Dim dthead_table As New pointageDataSet.retour_enteteDataTable
         Dim startcode As Integer
         If nature = typeretour.INVENT Then
@@ -1391,13 +1391,13 @@ Module utilitaires
         End If
 
         ' An id that already exists is refused with the label at offset 14 for its nature.
-        dthead_table = dthead.GetByID(nom)
+        dthead_table = dahead.GetByID(nom)
 
         'si existe ?
         If dthead_table.Rows.Count = 0 Then
             'stockage en base retour membre
             Try
-                dthead.InsertRetour(nom, nature, Lit_Parametres("nb_zone"))
+                dahead.InsertRetour(nom, nature, Lit_Parametres("nb_zone"))
             Catch ex As Exception
                 ErrBB(CodeMessage.majBDDNOK, ApplicationAction.MAJBDD, ftpAction.MAJBDD, "", "", nature & "creation retour", ex, False, NiveauLOG.UN)
                 Return False
@@ -1571,14 +1571,14 @@ Module utilitaires
     End Function
     Public Function traitement(ByVal etat As CrystalReport1, ByVal id As String, ByVal nature As typeretour) As Boolean
         Dim dahead As New pointageDataSetTableAdapters.retour_enteteTableAdapter
-        Dim dtHEader As pointageDataSet.retour_enteteDataTable
+        Dim dtHeader As pointageDataSet.retour_enteteDataTable
         Dim drHeader As pointageDataSet.retour_enteteRow
         Dim pj As String = Nothing
         Dim fileinventaire As String = Nothing
         Dim retmes As String = Nothing
-        dtHEader = dahead.GetEnvoyer(id)
-        If dtHEader.Rows.Count = 1 Then
-            drHeader = dtHEader.Rows(0)
+        dtHeader = dahead.GetEnvoyer(id)
+        If dtHeader.Rows.Count = 1 Then
+            drHeader = dtHeader.Rows(0)
             ' Only a header flagged as sent is mailed. On success the report is exported as PDF
             ' and attached. On failure the body carries the error text and no file is attached.
             If drHeader.envoye = 1 Then
@@ -1706,22 +1706,22 @@ Module utilitaires
     End Function
     Public Function sendallFileFTP() As Boolean
         Dim ret As Boolean = True
-        Dim locaFiles() As String = System.IO.Directory.GetFileSystemEntries(getvaleur("ftpRetourLocal"))
+        Dim localFiles() As String = System.IO.Directory.GetFileSystemEntries(getvaleur("ftpRetourLocal"))
         Dim i As Integer
         Dim retmes As String = Nothing
         Dim localfile As String = Nothing
         Dim fTARGET As String = Nothing
-        For i = 0 To locaFiles.GetUpperBound(0)
-            If locaFiles(i).Contains("_SEND.") Then
+        For i = 0 To localFiles.GetUpperBound(0)
+            If localFiles(i).Contains("_SEND.") Then
                 ' Extension returns the leading dot, so the extension parameters must include it
                 ' to match.
-                If GetExtension(locaFiles(i)) = getvaleur("extensionfichierINV") Or GetExtension(locaFiles(i)) = getvaleur("extensionfichierRET") Or GetExtension(locaFiles(i)) = getvaleur("extensionfichierRETDEF") Then
-                    localfile = locaFiles(i)
-                    fTARGET = (Lit_Parametres("ftpupload") + "\" + System.IO.Path.GetFileName(locaFiles(i))).Replace("\", unix)
+                If GetExtension(localFiles(i)) = getvaleur("extensionfichierINV") Or GetExtension(localFiles(i)) = getvaleur("extensionfichierRET") Or GetExtension(localFiles(i)) = getvaleur("extensionfichierRETDEF") Then
+                    localfile = localFiles(i)
+                    fTARGET = (Lit_Parametres("ftpupload") + "\" + System.IO.Path.GetFileName(localFiles(i))).Replace("\", unix)
                     If sendFileFtp(fTARGET, localfile, retmes) Then
                         ' sendFileFtp has already moved the sent file to its path plus ".SAVE", so
                         ' this removes the copy kept after a successful resend.
-                        System.IO.File.Delete(locaFiles(i) + ".SAVE")
+                        System.IO.File.Delete(localFiles(i) + ".SAVE")
                     Else
                         ret = False
                     End If
