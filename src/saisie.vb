@@ -81,8 +81,6 @@ Public Class saisie
         Dim ventesadapter As New WindowsApplication1.pointageDataSetTableAdapters.ventesTableAdapter
         Dim promoAdapter As New WindowsApplication1.pointageDataSetTableAdapters.promotionsTableAdapter
         Dim evtdt As New pointageDataSet.promotionsDataTable
-        Dim prixadapter As New WindowsApplication1.pointageDataSetTableAdapters.prix_venteTableAdapter
-        Dim prixdt As New pointageDataSet.prix_venteDataTable
         Dim exceptionadapter As New WindowsApplication1.pointageDataSetTableAdapters.promotions_exceptionsTableAdapter
         Dim exceptiondt As New pointageDataSet.promotions_exceptionsDataTable
         Dim produitsAdapter As New WindowsApplication1.pointageDataSetTableAdapters.produitscompletsTableAdapter
@@ -91,7 +89,7 @@ Public Class saisie
 
         Dim currentprix As String = Nothing
 
-        Dim pv As Decimal = 0, evt_en_cours As String, cab1 As String = Nothing, codelibelle As String = Nothing, rc As String = Nothing
+        Dim pv As Decimal = 0, evt_en_cours As String, cab1 As String = Nothing, codelibelle As String = Nothing
 
         Dim evtsolde As Boolean = False
 
@@ -170,7 +168,7 @@ Public Class saisie
 
             evt_en_cours = exceptiondt.Rows(k)("code_evenement")
             'on va chercher si il y a un prix de solde dans la table des prix, si oui , on l'affiche
-            promoAdapter.FillBycode_evenement(evtdt, evt_en_cours.ToString())
+            promoAdapter.FillBycode_evenement(evtdt, evt_en_cours)
             codelibelle = "Promo Exceptionnelle"
             ' alors on cherche le prix 
             'on regarde d'abord avec la reference et le cab reference du produit à pointer
@@ -685,7 +683,7 @@ afficheprix:
 
                         ' A sale was recorded for this scan, so only its price is rewritten,
                         ' keeping the same row.
-                        ventesadapter.UpdatePV(New Decimal?(CType(inputprix, Decimal)), CInt(indexvente.Text))
+                        ventesadapter.UpdatePV(CType(inputprix, Decimal), CInt(indexvente.Text))
                         prix.Text = inputprix
                     Else
                         'on la cree'

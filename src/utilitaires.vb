@@ -73,7 +73,6 @@ Module utilitaires
     ''' null text gives "null".
     ''' </summary>
     Public Function lit_libelle(ByVal id As Integer)
-        Dim ret As String = ""
         Dim row As DataRow = Nothing
         Try
             row = libelle.FindByidlangue(id, langue)
@@ -88,7 +87,6 @@ Module utilitaires
     End Function
     Public Function testftp(ByVal ftp As Boolean) As Boolean
         Dim ftpClient As New Rebex.Net.Ftp
-        Dim exist As Boolean
         If ftp = False Then Return True
         ' vérification des fichiers du répertoires ZERO
         Try
@@ -118,14 +116,12 @@ Module utilitaires
         End Try
         ' vérification de l'existence d'un fichier
         Try
-            Dim err As Rebex.Net.FtpException = Nothing
             ' The downloaded test file is deleted once seen, so the next test starts from the same
             ' empty state.
             If My.Computer.FileSystem.FileExists(ftpLocalTestFile) Then
                 My.Computer.FileSystem.DeleteFile(ftpLocalTestFile)
-                exist = True
             Else
-                ErrBB(CodeMessage.existNOK, ApplicationAction.TEST, ftpAction.EXISTE, ftpLocalTestFile, "", "", err, False, NiveauLOG.ZERO)
+                ErrBB(CodeMessage.existNOK, ApplicationAction.TEST, ftpAction.EXISTE, ftpLocalTestFile, "", "", Nothing, False, NiveauLOG.ZERO)
                 ftpClient.Disconnect()
                 Return False
             End If
@@ -140,7 +136,6 @@ Module utilitaires
     ''' never fatal.
     ''' </summary>
     Public Function Lit_Parametres(ByVal chaine As String) As String
-        Dim temp As String = ""
         Dim parametre As String = ""
 
         Try
@@ -341,10 +336,7 @@ Module utilitaires
     End Function
     Public Function initDataCaisseGlobal()
         'init du filtre
-        Dim dt As New pointageDataSet.ventesDataTable
         Dim da As New pointageDataSetTableAdapters.ventesTableAdapter
-        Dim ret As Integer = 0
-        Dim montant As Decimal = 0
 
         Try
 
@@ -535,8 +527,6 @@ Module utilitaires
         Dim dt As New pointageDataSet.produitsDataTable
         Dim da_dim As New pointageDataSetTableAdapters.dimensionTableAdapter
         Dim dt_dim As New pointageDataSet.dimensionDataTable
-        Dim da_prix As New pointageDataSetTableAdapters.prix_venteTableAdapter
-        Dim dt_prix As New pointageDataSet.prix_venteDataTable
         Dim da_promo As New pointageDataSetTableAdapters.promotionsTableAdapter
         Dim dt_promo As New pointageDataSet.promotionsDataTable
         Dim da_promoexc As New pointageDataSetTableAdapters.promotions_exceptionsTableAdapter
@@ -945,7 +935,6 @@ Module utilitaires
         Dim nomfichier As String, cheminCompletFichierLocal As String, cheminCompletFichierDistant As String
         Dim lignefichier As String
         Dim prixvente As String
-        Dim ret As Boolean = True
 
         Try
             da_vente.FillAexporter(dt_vente)
@@ -1083,7 +1072,6 @@ Module utilitaires
     End Function
 
     Public Function initProduits(ByVal f As saisie) As Boolean
-        Dim da As New pointageDataSetTableAdapters.produitscompletsTableAdapter
         Dim dap As New pointageDataSetTableAdapters.prix_venteTableAdapter
 
         AfficheMessage(lit_libelle(3007), 0)
@@ -1326,7 +1314,7 @@ Module utilitaires
             f.GrpSaisie.Visible = True
             f.TxtCab.Focus()
             If nature = typeretour.INVENT Then
-                dthead_table = dahead.GetDataRetour(0, 0, f.TxtIdRetour.Text)
+                dthead_table = dahead.GetDataRetour(0, typeretour.INVENT, f.TxtIdRetour.Text)
                 dthead_row = dthead_table.Rows(0)
                 Dim daparam As New parametresTableAdapter
                 f.selectZone.Maximum = daparam.getnbZone()
@@ -1449,7 +1437,6 @@ Module utilitaires
     End Function
     Public Function Sauvegarder(ByVal f As retourProduits, ByVal nature As typeretour) As Boolean
         Dim daligne As New pointageDataSetTableAdapters.retour_inventaire_ligneTableAdapter
-        Dim dataligne As New pointageDataSet.retour_inventaire_ligneDataTable
         Dim dbrow As DataGridViewRow
         Dim row As Integer
         Try
@@ -1752,12 +1739,10 @@ Module utilitaires
         Return (New System.IO.FileInfo(path)).Extension
     End Function
     Public Function code(ByVal prefix As String, ByVal suffix As String) As String
-        Dim id As String
         ' The id has the form prefix_store_yyyyMMdd_suffix. decode and numeroRetour read its parts
         ' by position (1 for the store, 3 for the sequence), so a store code or prefix containing
         ' "_" shifts every part after it.
-        id = prefix + "_" + Lit_Parametres("magasin") + "_" & Now.Year & i2s(Now.Month, 2) + i2s(Now.Day, 2) + "_" + suffix
-        Return id
+        Return prefix + "_" + Lit_Parametres("magasin") + "_" & Now.Year & i2s(Now.Month, 2) + i2s(Now.Day, 2) + "_" + suffix
     End Function
     Public Function decode(ByVal id As String) As String()
         Return (Split(id, "_"))
@@ -1780,7 +1765,7 @@ Module utilitaires
         End If
     End Function
     Public Function i2s(ByVal i As Integer, ByVal l As Integer) As String
-        Dim ret, r As String
+        Dim ret As String
         Dim j As Integer
         ret = ""
         ' Left-pads with zeros to l characters and never truncates: i2s(7, 3) is "007" and
@@ -1788,8 +1773,7 @@ Module utilitaires
         For j = 1 To (l - i.ToString.Length)
             ret = ret + "0"
         Next
-        r = ret + i.ToString
-        Return r
+        Return ret + i.ToString
     End Function
     Public Function sendFileFtp(ByVal outFtpFullPath As String, ByVal outlocalfileFullPath As String, ByRef retmes As String) As Boolean
         Dim ftpClient As New Rebex.Net.Ftp
@@ -1844,8 +1828,6 @@ Module utilitaires
         Dim attachment As System.Net.Mail.Attachment
         Dim login As String = Nothing
         Dim passwd As String = Nothing
-        Dim smtps() As String = Nothing
-        Dim nomfunction As String = "Envoi Mail"
 
         smtp = Lit_Parametres("SMTP")
 

@@ -15,7 +15,6 @@ Module utilitaires_SQL
     Public Function sqlReadone(NomTable As String, NomChamp As String, ByRef Retvalue As String, ParamArray liste() As String) As String
         Dim connect As New SqlClient.SqlConnection
         Dim command As New SqlClient.SqlCommand
-        Dim retour As String
         Dim erreur As String = ""
         Dim i As Integer
         Dim bas As Integer
