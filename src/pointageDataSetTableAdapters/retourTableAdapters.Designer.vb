@@ -236,7 +236,7 @@ Namespace pointageDataSetTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
-        Public Overloads Overridable Function GetDataById1(ByVal dataTable As pointageDataSet.retour_inventaire_ligneDataTable, ByVal id As String) As Integer
+        Public Overloads Overridable Function FillById(ByVal dataTable As pointageDataSet.retour_inventaire_ligneDataTable, ByVal id As String) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(3)
             If (id Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("id")
