@@ -41,7 +41,7 @@ Partial Public Class Travaux
     End Function
 
     <Fact>
-    Public Sub T01_J1_OuvrirLaCaisse()
+    Public Sub T01_OuvrirLaCaisse()
         ' A new session, its data imported from the FTP files, which moved to the back folder.
         Assert.Equal(1, CInt(Valeur("SELECT COUNT(*) FROM caisses WHERE ouvert = 1 AND date_fermeture IS NULL")))
         Assert.Equal(7, CInt(Valeur("SELECT COUNT(*) FROM produits")))
@@ -72,7 +72,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T02_J2_VendreUnArticle()
+    Public Sub T02_VendreUnArticle()
         Dim avant = NombreVentes()
         Assert.Empty(Scanne("3000000000011"))
         Assert.Equal(avant + 1, NombreVentes())
@@ -88,7 +88,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T03_J2_PrixPromotionnels()
+    Public Sub T03_PrixPromotionnels()
         ' A promotion of the day beats the standard price, even one given for this barcode.
         Scanne("3000000000035")
         Assert.Equal(19.9D, CDec(DerniereVente("PV_TTC")))
@@ -110,7 +110,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T04_J2_SansPrixOuInconnuRienNestVendu()
+    Public Sub T04_SansPrixOuInconnuRienNestVendu()
         Dim avant = NombreVentes()
         Assert.Empty(Scanne("3999999999999"))
         Programme.Sur(Sub() Assert.Equal("code barre inconnu", Ecran().description.Text))
@@ -122,7 +122,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T05_J3_ReprendreUnArticle()
+    Public Sub T05_ReprendreUnArticle()
         Programme.Fait(Sub() Ecran().chkretour.Checked = True)
         Scanne("3000000000011")
         Assert.Equal(-1, CInt(DerniereVente("quantite")))
@@ -130,7 +130,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T06_J4_ChangerLePrix()
+    Public Sub T06_ChangerLePrix()
         Scanne("3000000000028")
         Dim index = CInt(DerniereVente("[index]"))
         Programme.Sur(Sub() Assert.True(Ecran().Btnchangeprix.Visible))
@@ -153,7 +153,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T07_J5_ChoisirUnProduitALaMain()
+    Public Sub T07_ChoisirUnProduitALaMain()
         Dim avant = NombreVentes()
         ' No reference chosen: a message, and nothing is sold.
         Dim vide = Programme.Ouvre(Of saisiemanuelle)(Sub() Ecran().BtnManuel.PerformClick())
@@ -171,7 +171,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T08_J6_VoirLesEncaissements()
+    Public Sub T08_VoirLesEncaissements()
         Dim totaux = Programme.Ouvre(Of VisuCaisseGlobal)(Sub() Ecran().encours.PerformClick())
         ' Sold 49,90 19,90 59,90 35,50 12,50 19,90; returned 49,90.
         Programme.Sur(Sub()
@@ -211,7 +211,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T08b_J2_CodeBarreA12Chiffres()
+    Public Sub T08b_CodeBarreA12Chiffres()
         ' With CAB0 = V, a 12-digit code starting with 00000 is completed with a leading 0.
         Scanne("000001234567")
         Assert.Equal("0000001234567", CStr(DerniereVente("codebarre")))
@@ -219,7 +219,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T18_J14_QuitterLeProgramme()
+    Public Sub T18_QuitterLeProgramme()
         ' While the till is open, closing the sales screen asks first; No keeps it open.
         Programme.Reponses.Enqueue("No")
         Programme.Fait(Sub() Ecran().Close())
@@ -229,7 +229,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T19_J7_FermerLaCaisse()
+    Public Sub T19_FermerLaCaisse()
         Dim caisse = globals.Caisse
         Programme.Reponses.Enqueue("Yes")
         Dim totaux = Programme.Ouvre(Of VisuCaisseGlobal)(Sub() Ecran().btncloture.PerformClick())

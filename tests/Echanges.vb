@@ -1,6 +1,6 @@
 Imports WindowsApplication1
 
-''' <summary>The exchanges with the head office (J8, J9) and the error journal (J10).</summary>
+''' <summary>The exchanges with the head office and the error journal.</summary>
 Partial Public Class Travaux
 
     ''' <summary>Runs a while the program's FTP host is an address where no server answers.</summary>
@@ -21,7 +21,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T09_J8_DescendreLesDonnees()
+    Public Sub T09_DescendreLesDonnees()
         ' A known barcode gets its new description, a new one is added; a new standard price
         ' replaces the earlier one of the same reference, tariff, event and store. The file's
         ' prefix is read without case.
@@ -36,7 +36,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T10_J8_FormatProduitV2()
+    Public Sub T10_FormatProduitV2()
         ' The V2.0 layout keeps the FA lines only, with their fields at 1, 3, 36, 37 and 40.
         utilitaires.setvaleur("FA_FORMAT", "V2.0", "V1.0")
         Try
@@ -51,7 +51,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T11_J10_LireEtEnvoyerLeJournal()
+    Public Sub T11_LireEtEnvoyerLeJournal()
         Dim avant = Directory.GetFiles("/tmp/pointage/mail/new").Length
         Dim journal = Programme.Ouvre(Of erreur)(Sub() Ecran().feu.PerformClick())
         Dim niveau0 As Integer, niveau1 As Integer
@@ -77,7 +77,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T15_J9_RemonterLesDonnees()
+    Public Sub T15_RemonterLesDonnees()
         Dim avant = Directory.GetFiles(Path.Combine(FTP, "remonte"), "001_*").Length
         Dim aExporter = CInt(Valeur("SELECT COUNT(*) FROM ventes WHERE export = 0"))
         Assert.NotEqual(0, aExporter)
@@ -95,7 +95,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T16_J6_LigneExporteeNonSupprimee()
+    Public Sub T16_LigneExporteeNonSupprimee()
         Dim totaux = Programme.Ouvre(Of VisuCaisseGlobal)(Sub() Ecran().encours.PerformClick())
         Dim detail = Programme.Ouvre(Of DetailCaisse)(Sub() totaux.btndetail.PerformClick())
         Dim lignes = Programme.Sur(Function() detail.Ventescompletes.Rows.Count)
@@ -112,7 +112,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T17_J1_TestFtp()
+    Public Sub T17_TestFtp()
         ' The test run when an open session is resumed: the test file comes down (and is removed),
         ' or the server does not answer.
         Assert.True(utilitaires.testftp(True))

@@ -1,6 +1,6 @@
 Imports WindowsApplication1
 
-''' <summary>The inventory, the return and the defective return (J11 to J13) on the retourProduits screen.</summary>
+''' <summary>The inventory, the return and the defective return on the retourProduits screen.</summary>
 Partial Public Class Travaux
 
     ''' <summary>The defective return whose file could not be sent (T14), sent again by T15.</summary>
@@ -33,7 +33,7 @@ Partial Public Class Travaux
     End Function
 
     <Fact>
-    Public Sub T12_J11_CompterLeStock()
+    Public Sub T12_CompterLeStock()
         Dim f = OuvreDocument(Function() Ecran().Inventaire)
         ' Creation: a name, two zones.
         Programme.Fait(Sub()
@@ -111,7 +111,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T12b_J11_NomsRefuses()
+    Public Sub T12b_NomsRefuses()
         ' A name with "_" (the id's separator) is refused, and so is a name already used today.
         Dim f = OuvreDocument(Function() Ecran().Inventaire)
         Dim entetes = CInt(Valeur("SELECT COUNT(*) FROM retour_inventaire_entete"))
@@ -132,7 +132,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T13_J12_RetournerDesArticles()
+    Public Sub T13_RetournerDesArticles()
         Dim f = OuvreDocument(Function() Ecran().Retour)
         Programme.Fait(Sub() f.btnCreer.PerformClick())
         Dim id = Programme.Sur(Function() f.TxtIdRetour.Text)
@@ -154,7 +154,7 @@ Partial Public Class Travaux
     End Sub
 
     <Fact>
-    Public Sub T14_J13_RetournerDesArticlesDefectueux()
+    Public Sub T14_RetournerDesArticlesDefectueux()
         Dim f = OuvreDocument(Function() Ecran().RetourDefectueux)
         Programme.Fait(Sub() f.btnCreer.PerformClick())
         ScanneRetour(f, "3000000000066")
