@@ -26,7 +26,7 @@ Partial Class Inventaire_Retour_Ligne_Menu
         Me.txtadd = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.lblqte = New System.Windows.Forms.Label()
-        Me.lblalpha = New System.Windows.Forms.Label()
+        Me.lbladd = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
         'btnAnnuler
@@ -100,14 +100,14 @@ Partial Class Inventaire_Retour_Ligne_Menu
         Me.lblqte.TabIndex = 25
         Me.lblqte.Text = "Label2"
         '
-        'lblalpha
+        'lbladd
         '
-        Me.lblalpha.AutoSize = True
-        Me.lblalpha.Location = New System.Drawing.Point(132, 9)
-        Me.lblalpha.Name = "lblalpha"
-        Me.lblalpha.Size = New System.Drawing.Size(39, 13)
-        Me.lblalpha.TabIndex = 26
-        Me.lblalpha.Text = "Label3"
+        Me.lbladd.AutoSize = True
+        Me.lbladd.Location = New System.Drawing.Point(132, 9)
+        Me.lbladd.Name = "lbladd"
+        Me.lbladd.Size = New System.Drawing.Size(39, 13)
+        Me.lbladd.TabIndex = 26
+        Me.lbladd.Text = "Label3"
         '
         'Inventaire_Retour_Ligne_Menu
         '
@@ -115,7 +115,7 @@ Partial Class Inventaire_Retour_Ligne_Menu
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(237, 168)
         Me.ControlBox = False
-        Me.Controls.Add(Me.lblalpha)
+        Me.Controls.Add(Me.lbladd)
         Me.Controls.Add(Me.lblqte)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.txtadd)
@@ -137,5 +137,5 @@ Partial Class Inventaire_Retour_Ligne_Menu
     Friend WithEvents txtadd As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents lblqte As System.Windows.Forms.Label
-    Friend WithEvents lblalpha As System.Windows.Forms.Label
+    Friend WithEvents lbladd As System.Windows.Forms.Label
 End Class

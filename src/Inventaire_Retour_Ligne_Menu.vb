@@ -6,7 +6,7 @@ Public Class Inventaire_Retour_Ligne_Menu
         setControl(btnAnnuler, 0, NatureControle.BTN, "annuler")
 
         setControl(lblqte, 99002, NatureControle.TEXT_READ, "")
-        setControl(lblalpha, 99003, NatureControle.TEXT_READ, "")
+        setControl(lbladd, 99003, NatureControle.TEXT_READ, "")
         Me.Text = lit_libelle(99001)
         
         ' Tag is the row index in GridListeProduit; column 5 holds that line's quantity, shown as
